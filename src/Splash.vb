@@ -23,6 +23,5 @@ Public Class Splash
          {New PointF(0, 15), New PointF(15, 15), _
          New PointF(15, 0)})
         gb.Dispose()
-        g.Dispose()
     End Sub
 End Class

@@ -242,7 +242,6 @@ Public Class frm1
             Dim myBrush As System.Drawing.Drawing2D.LinearGradientBrush = New System.Drawing.Drawing2D.LinearGradientBrush(CType(sender, System.Windows.Forms.Form).ClientRectangle, System.Drawing.Color.FromArgb(&HFFFAFAF8), System.Drawing.Color.FromArgb(&HFFD8E4F8), System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal)
             g1.FillRectangle(myBrush, g1.VisibleClipBounds)
             myBrush.Dispose()
-            g1.Dispose()
         Catch ex As Exception
         End Try
 
