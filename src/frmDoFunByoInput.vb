@@ -86,8 +86,6 @@ Public Class frmDoFunByoInput
             Destination.FillRectangle(GrBrushFromForm, Destination.VisibleClipBounds)
             'ブラシの解放'
             GrBrushFromForm.Dispose()
-            '描画先オブジェクトの解放'
-            Destination.Dispose()
         Catch ex As Exception
         End Try
     End Sub

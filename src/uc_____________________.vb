@@ -104,7 +104,6 @@ Public Class ucお問合せ先_メタデータのお問合せ先_パネル
                         Color.FromArgb(255, 244, 246, 248), Color.FromArgb(255, 230, 237, 248), System.Drawing.Drawing2D.LinearGradientMode.Horizontal)
         g.FillRectangle(br, g.VisibleClipBounds)
         br.Dispose()
-        g.Dispose()
     End Sub
 
 

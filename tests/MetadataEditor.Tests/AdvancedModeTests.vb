@@ -1,0 +1,69 @@
+Public Class AdvancedModeTests
+    <Fact>
+    Public Sub NextWalksEveryPageInOrderAndBackReturnsToStart()
+        Dim form = StartAdvanced()
+        Assert.Equal(35, form._panels.Panels.Count)
+        Assert.IsType(Of MetadataEditor.ucStart)(form._panels.CurrentPanel)
+        Assert.False(form.btnReturn.Enabled)
+
+        Dim visited As New List(Of String)
+        visited.Add(form._panels.CurrentPanel.Count)
+        Do Until TypeOf form._panels.CurrentPanel Is MetadataEditor.ucEnd OrElse visited.Count > 40
+            form.btnNext.PerformClick()
+            Application.DoEvents()
+            visited.Add(form._panels.CurrentPanel.Count)
+        Loop
+        ' Pages on the select pages are shown only once chosen, so the walk skips them.
+        Assert.Equal({"1", "2", "3", "4", "10", "11", "15", "16", "18", "20", "24", "32", "33", "34"}, visited.ToArray())
+        Assert.True(form.btnOK.Enabled)
+        Assert.False(form.btnNext.Enabled)
+
+        For i = 1 To visited.Count - 1
+            form.btnReturn.PerformClick()
+            Application.DoEvents()
+        Next
+        Assert.IsType(Of MetadataEditor.ucStart)(form._panels.CurrentPanel)
+        form.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub TickingAnOptionalPageAddsItsNodeAndUntickingRemovesIt()
+        Dim form = StartAdvanced()
+        Dim choose = Page(Of MetadataEditor.uc概要_その他)(form)
+        Dim purpose = Page(Of MetadataEditor.uc概要_目的と状態)(form)
+        Dim parent = form.tvNodes.Nodes("データの概要")
+        Assert.False(purpose.ControlEnabled)
+
+        choose.chkMokuteki.Checked = True
+        Assert.True(parent.Nodes.ContainsKey(purpose.myName))
+        Assert.True(purpose.ControlEnabled)
+
+        choose.chkMokuteki.Checked = False
+        Assert.False(parent.Nodes.ContainsKey(purpose.myName))
+        Assert.False(purpose.ControlEnabled)
+        form.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub AValueOnTheSecondTabLandsInTheSecondGroup()
+        Dim form = StartAdvanced()
+        Dim keywords = Page(Of MetadataEditor.uc概要_記述的キーワード)(form)
+        keywords.Uc概要_記述的キーワード_パネル2.ucKeyWordType.cmbCombo.SelectedIndex = 1
+
+        Dim groups = keywords.Uc概要_記述的キーワード_パネル2.ucKeyWordType.currentNode.OwnerDocument.GetElementsByTagName("descriptiveKeywords")
+        Assert.Equal("", groups(0).Item("type").InnerText)
+        Assert.Equal("001", groups(1).Item("type").InnerText)
+        form.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub AValueOnTheAdvancedPageShowsOnTheSimplePage()
+        Dim form = StartAdvanced()
+        Page(Of MetadataEditor.uc概要_基本情報)(form).ucTitle.txtText.Text = "空間データA"
+        form.tsbMode.PerformClick()
+        Application.DoEvents()
+        Assert.Same(form._panels.DefaultPanel, form._panels.CurrentPanel)
+        Assert.Equal("空間データA", SimplePage(form).ucTxtTitle.txtText.Text)
+        form.Dispose()
+    End Sub
+End Class
