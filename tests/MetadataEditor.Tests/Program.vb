@@ -33,3 +33,85 @@ Module Advanced
         Return Nothing
     End Function
 End Module
+
+Module Dialogs
+    ''' <summary>
+    ''' Answers the modal windows that the program opens next, one answer each, in order. Each
+    ''' answer gets the window and says what the user does in it; its text is kept in Seen.
+    ''' </summary>
+    Public Seen As New List(Of String)
+
+    Sub Answer(ParamArray answers() As Action(Of Form))
+        Dim queue As New Queue(Of Action(Of Form))(answers)
+        Dim timer As New Timer With {.Interval = 50}
+        Seen.Clear()
+        AddHandler timer.Tick,
+            Sub()
+                For Each f As Form In Application.OpenForms
+                    If f.Modal AndAlso f.Visible AndAlso queue.Count > 0 Then
+                        Seen.Add(f.Text & ": " & Message(f) & Texts(f))
+                        queue.Dequeue()(f)
+                        If queue.Count = 0 Then timer.Stop()
+                        Exit For
+                    End If
+                Next
+            End Sub
+        timer.Start()
+    End Sub
+
+    ''' <summary>The message of a MessageBox, which Mono draws instead of showing it in a control.</summary>
+    Function Message(ByVal f As Form) As String
+        Dim s = ""
+        For Each field In f.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.DeclaredOnly)
+            If field.FieldType Is GetType(String) Then s &= field.GetValue(f) & " "
+        Next
+        Return s
+    End Function
+
+    Function Texts(ByVal c As Control) As String
+        Dim s = ""
+        For Each k As Control In c.Controls
+            s &= k.Text & " " & Texts(k)
+        Next
+        Return s
+    End Function
+
+    ''' <summary>Presses the button whose text starts with the given text.</summary>
+    Function Press(ByVal text As String) As Action(Of Form)
+        Return Sub(f) Find(f, text).PerformClick()
+    End Function
+
+    Private Function Find(ByVal c As Control, ByVal text As String) As Button
+        For Each k As Control In c.Controls
+            If TypeOf k Is Button AndAlso k.Visible AndAlso k.Text.StartsWith(text) Then Return DirectCast(k, Button)
+            Dim b = Find(k, text)
+            If b IsNot Nothing Then Return b
+        Next
+        Return Nothing
+    End Function
+End Module
+
+Module Documents
+    ''' <summary>Fills the required fields of the pages that 詳細モード always checks.</summary>
+    Sub FillAdvanced(ByVal form As MetadataEditor.frm1)
+        Dim basic = Page(Of MetadataEditor.uc概要_基本情報)(form)
+        basic.ucTitle.txtText.Text = "空間データA"
+        basic.UcYoyaku.txtText.Text = "要約"
+        basic.UcDateOnly1.txtYear.Text = "2024" : basic.UcDateOnly1.txtMonth.Text = "3" : basic.UcDateOnly1.txtDay.Text = "5"
+        Dim area = Area1(form)
+        area.ucWest.txtText.Text = "139.5" : area.ucEast.txtText.Text = "139.9"
+        area.ucSouth.txtText.Text = "35.5" : area.ucNorth.txtText.Text = "35.8"
+        area.UcZahyokei2.cmbCombo.SelectedIndex = 1
+        area.ucTitle2.cmbCombo.SelectedItem = "測量法施行令"
+        Page(Of MetadataEditor.ucお問合せ先_メタデータのお問合せ先)(form).Ucお問合せ先_メタデータのお問合せ先_パネル1.ucSosikimei.txtText.Text = "国土地理院"
+    End Sub
+
+    Function Area1(ByVal form As MetadataEditor.frm1) As MetadataEditor.ucデータの整備範囲_整備範囲の緯度経度_パネル
+        Return Page(Of MetadataEditor.ucデータの整備範囲_整備範囲の緯度経度)(form).Ucデータの整備範囲_整備範囲の緯度経度_パネル1
+    End Function
+
+    ''' <summary>The document that frm1 edits.</summary>
+    Function Doc(ByVal form As MetadataEditor.frm1) As MetadataEditor.clsXmlDocment
+        Return DirectCast(GetType(MetadataEditor.frm1).GetField("_xmlDoc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(form), MetadataEditor.clsXmlDocment)
+    End Function
+End Module

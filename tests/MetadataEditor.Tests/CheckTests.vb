@@ -1,0 +1,70 @@
+Public Class CheckTests
+    <Fact>
+    Public Sub SimpleModeCheckSaysAllIsEnteredOnceRequiredFieldsAreFilled()
+        Dim form = StartForm()
+        Dim page = SimplePage(form)
+        page.ucMetaDataName.txtText.Text = "A-1"
+        page.ucTxtTitle.txtText.Text = "作業A"
+        page.ucTxtYoyaku.txtText.Text = "要約"
+        page.ucDate.txtYear.Text = "2024" : page.ucDate.txtMonth.Text = "3" : page.ucDate.txtDay.Text = "5"
+        page.ucSosikimei.txtText.Text = "国土地理院"
+        page.UcTEL.txtText.Text = "029-864-1111"
+        page.UcCity1.txtText.Text = "茨城県つくば市"
+
+        Answer(Press("OK"))
+        form.tsbCheck.PerformClick()
+        Assert.Contains("検査: メタデータは正しく入力されています。", Assert.Single(Seen))
+        form.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub AdvancedCheckPassesACompleteDocumentAgainstTheSchema()
+        Dim form = StartAdvanced()
+        FillAdvanced(form)
+        Dim check As New MetadataEditor.clsPanelsValidater With {.formPanels = form._panels, .xmlDoc = Doc(form)}
+        check.Validate()
+        Assert.Equal("", check.ResultString)
+
+        Answer(Press("OK"))
+        form.tsbCheck.PerformClick()
+        Assert.Contains("メタデータは正しく入力されています。", Assert.Single(Seen))
+        form.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub ANonNumericCoordinateIsASchemaError()
+        Dim form = StartAdvanced()
+        FillAdvanced(form)
+        Area1(form).ucWest.txtText.Text = "-"
+
+        Answer(Press("OK"))
+        form.tsbCheck.PerformClick()
+        Assert.StartsWith("チェック結果: ", Assert.Single(Seen))
+        Assert.Contains("westBoundLongitude", Seen(0))
+        Assert.Contains("このデータにはJMP2.0に準拠した必須情報が不足しています。", Seen(0))
+        form.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub AnEmptyRequiredFieldOnAnEnabledPageIsListedWithoutSchemaErrors()
+        Dim form = StartAdvanced()
+        FillAdvanced(form)
+        Page(Of MetadataEditor.uc概要_その他)(form).chkKijyutu.Checked = True
+        Area1(form).ucEast.txtText.Text = "-"
+
+        Dim check As New MetadataEditor.clsPanelsValidater With {.formPanels = form._panels, .xmlDoc = Doc(form)}
+        check.Validate()
+        Assert.Equal("[データの概要_記述的キーワード(1)] [キーワード]" & Environment.NewLine, check.ResultString)
+        form.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub CancelOnTheCheckListOfASaveSavesNothing()
+        Dim form = StartForm()
+        Answer(Press("キャンセル"))
+        Assert.False(Doc(form).SaveWithDialog(form))
+        Assert.Contains("[助言番号]", Assert.Single(Seen))
+        Assert.Contains("保存しますか？", Seen(0))
+        form.Dispose()
+    End Sub
+End Class
