@@ -115,3 +115,35 @@ Module Documents
         Return DirectCast(GetType(MetadataEditor.frm1).GetField("_xmlDoc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(form), MetadataEditor.clsXmlDocment)
     End Function
 End Module
+
+Module Files
+    ''' <summary>In Mono's file dialog: picks the file type, types the path and presses Open or Save.</summary>
+    Function ChooseFile(ByVal path As String, Optional ByVal fileType As Integer = 0) As Action(Of Form)
+        Return Sub(f)
+                   Dim boxes = f.Controls.OfType(Of ComboBox)().Where(Function(c) c.GetType() Is GetType(ComboBox)).ToArray()
+                   boxes(0).SelectedIndex = fileType
+                   boxes(1).Text = path
+                   f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
+               End Sub
+    End Function
+
+    Function TempPath(ByVal name As String) As String
+        Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), "metadataeditor-tests")
+        IO.Directory.CreateDirectory(dir)
+        Dim path = IO.Path.Combine(dir, name)
+        If IO.File.Exists(path) Then IO.File.Delete(path)
+        Return path
+    End Function
+
+    ''' <summary>Fills the simple page so that its check passes.</summary>
+    Sub FillSimple(ByVal form As MetadataEditor.frm1)
+        Dim page = SimplePage(form)
+        page.ucMetaDataName.txtText.Text = "A-1"
+        page.ucTxtTitle.txtText.Text = "作業A"
+        page.ucTxtYoyaku.txtText.Text = "要約"
+        page.ucDate.txtYear.Text = "2024" : page.ucDate.txtMonth.Text = "3" : page.ucDate.txtDay.Text = "5"
+        page.ucSosikimei.txtText.Text = "国土地理院"
+        page.UcTEL.txtText.Text = "029-864-1111"
+        page.UcCity1.txtText.Text = "茨城県つくば市"
+    End Sub
+End Module
