@@ -66,4 +66,29 @@ Public Class AdvancedModeTests
         Assert.Equal("空間データA", SimplePage(form).ucTxtTitle.txtText.Text)
         form.Dispose()
     End Sub
+
+    <Fact>
+    Public Sub TreeImagesFollowTheEntryState()
+        Dim form = StartAdvanced()
+        Dim basic = Page(Of MetadataEditor.uc概要_基本情報)(form)
+        Dim node = form.tvNodes.Nodes("データの概要").Nodes(basic.myName)
+        Assert.Equal(1, node.ImageIndex)
+        FillAdvanced(form)
+        Assert.Equal(2, node.ImageIndex)
+        basic.UcYoyaku.txtText.Text = ""
+        Assert.Equal(1, node.ImageIndex)
+        form.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub CopyFillsTheReferenceSystemsFromTheCoverage()
+        Dim form = StartAdvanced()
+        FillAdvanced(form)
+        Dim systems = Page(Of MetadataEditor.uc参照系情報_参照系情報)(form)
+        systems.btnCopy.PerformClick()
+        Assert.Equal("JGD2000 / (B,L)", systems.Uc参照系情報_参照系情報_パネル1.ucZahyokei.currentNode.InnerText)
+        Assert.Equal("測量法施行令", systems.Uc参照系情報_参照系情報_パネル1.ucSansyokei.currentNode.InnerText)
+        Assert.Equal("2011-10-21", systems.Uc参照系情報_参照系情報_パネル1.UcDateOnly1.currentNode.InnerText)
+        form.Dispose()
+    End Sub
 End Class
