@@ -25,6 +25,18 @@ Public Class frmDoFunByoInput
         End Get
     End Property
 
+    ''' <summary>
+    ''' 緯度経度の入力欄の値を度分秒形式で入力し、確定した境界を十進法の数値で入力欄に戻す
+    ''' </summary>
+    Public Shared Sub Input(ByVal owner As Control, ByVal east As ucNumberText, ByVal west As ucNumberText, ByVal north As ucNumberText, ByVal south As ucNumberText)
+        Dim form As New frmDoFunByoInput
+        form.Initialize(east.txtText.Text, west.txtText.Text, north.txtText.Text, south.txtText.Text)
+        If form.ShowDialog(owner) <> DialogResult.OK Then Exit Sub
+        If form.Do_E <> ucDoFunByo.CNST_NG_VALUE Then east.txtText.Text = form.Do_E.ToString
+        If form.Do_W <> ucDoFunByo.CNST_NG_VALUE Then west.txtText.Text = form.Do_W.ToString
+        If form.Do_N <> ucDoFunByo.CNST_NG_VALUE Then north.txtText.Text = form.Do_N.ToString
+        If form.Do_S <> ucDoFunByo.CNST_NG_VALUE Then south.txtText.Text = form.Do_S.ToString
+    End Sub
 #End Region
 
     ''' <summary>

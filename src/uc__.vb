@@ -40,6 +40,11 @@ Public Class uc簡易
         System.Diagnostics.Process.Start("http://psgsv.gsi.go.jp/koukyou/rect/index.html")
     End Sub
 
+    '緯度経度を度分秒形式で入力する
+    Private Sub DoFunByoInput(ByVal sender As Object, ByVal e As System.EventArgs) Handles ucWest.GotFocusTextBox, ucEast.GotFocusTextBox, ucNorth.GotFocusTextBox, ucSouth.GotFocusTextBox
+        frmDoFunByoInput.Input(Me, ucEast, ucWest, ucNorth, ucSouth)
+    End Sub
+
     Private Sub uc簡易_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub

@@ -71,6 +71,11 @@ Public Class ucデータの整備範囲_整備範囲の緯度経度_パネル
         tsb緯度経度.CheckState = CheckState.Checked
     End Sub
 
+    '緯度経度を度分秒形式で入力する
+    Private Sub DoFunByoInput(ByVal sender As Object, ByVal e As System.EventArgs) Handles ucWest.GotFocusTextBox, ucEast.GotFocusTextBox, ucNorth.GotFocusTextBox, ucSouth.GotFocusTextBox
+        frmDoFunByoInput.Input(Me, ucEast, ucWest, ucNorth, ucSouth)
+    End Sub
+
     Private Sub btnLink_Click(sender As Object, e As EventArgs) Handles btnLink.Click
         System.Diagnostics.Process.Start("http://psgsv.gsi.go.jp/koukyou/rect/index.html")
     End Sub

@@ -37,4 +37,24 @@ Public Class SimpleModeTests
         Assert.DoesNotContain("[作業名]", check.ResultString)
         form.Dispose()
     End Sub
+
+    <Fact>
+    Public Sub DegreesMinutesAndSecondsGoIntoTheBoundsAsDecimalDegrees()
+        Dim form = StartForm()
+        Dim page = SimplePage(form)
+        Answer(Sub(f)
+                   Dim input = DirectCast(f, MetadataEditor.frmDoFunByoInput)
+                   input.UcDoFunByoE.txtDo.Text = "139" : input.UcDoFunByoE.txtFun.Text = "30" : input.UcDoFunByoE.txtByo.Text = "36"
+                   input.UcDoFunByoN.txtDo.Text = "35" : input.UcDoFunByoN.txtFun.Text = "45"
+                   input.btnOK.PerformClick()
+               End Sub)
+        page.ucEast.txtText.Focus()
+        Application.DoEvents()
+
+        Assert.Single(Seen)
+        Assert.Equal("139.51", page.ucEast.currentNode.InnerText)
+        Assert.Equal("35.75", page.ucNorth.currentNode.InnerText)
+        Assert.Equal("", page.ucWest.txtText.Text)
+        form.Dispose()
+    End Sub
 End Class
