@@ -11,6 +11,7 @@ Public Class FileJobTests
         Answer(Press("OK"), ChooseFile(TempPath("save")))
         form.名前を付けて保存ToolStripMenuItem1.PerformClick()
         Assert.Equal(2, Seen.Count)
+        Assert.Contains(" A-1 ", Seen(1))
 
         Dim bytes = IO.File.ReadAllBytes(path)
         Assert.Equal({&HEF, &HBB, &HBF}, bytes.Take(3).ToArray())
@@ -25,8 +26,9 @@ Public Class FileJobTests
         Assert.False(form.tsbUndo.Enabled)
 
         Doc(form).xmlDoc.SelectSingleNode("/*/*[local-name()='characterSet']").InnerText = "023"
-        Answer(Press("OK"))
-        form.上書き保存ToolStripMenuItem1.PerformClick()
+        Answer(Press("OK"), ChooseFile(TempPath("save")), Press("Yes"))
+        form.名前を付けて保存ToolStripMenuItem1.PerformClick()
+        Assert.Contains("ファイル " & path & " は既に存在します。", Seen(2))
         Dim text = IO.File.ReadAllText(path, System.Text.Encoding.GetEncoding("Shift_JIS"))
         Assert.StartsWith("<?xml version=""1.0"" encoding=""shift_jis""?>", text)
         Assert.Contains("<title>作業A</title>", text)
@@ -187,5 +189,25 @@ Public Class FileJobTests
         form.閉じるToolStripMenuItem2.PerformClick()
         Assert.Empty(Seen)
         Assert.True(form.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub FinishChecksThenSavesTheXml()
+        Dim form = StartAdvanced()
+        form.tvNodes.SelectedNode = form.tvNodes.Nodes("完了")
+        Assert.True(form.btnOK.Enabled)
+        Answer(Press("OK"))
+        form.btnOK.PerformClick()
+        Assert.Contains("[データの概要_概要] [空間データ名]", Assert.Single(Seen))
+
+        FillAdvanced(form)
+        Dim path = TempPath("finish.xml")
+        Answer(ChooseFile(path))
+        form.btnOK.PerformClick()
+        Assert.Single(Seen)
+        Dim saved As New XmlDocument
+        saved.Load(path)
+        Assert.Equal("空間データA", saved.GetElementsByTagName("title")(0).InnerText)
+        form.Dispose()
     End Sub
 End Class

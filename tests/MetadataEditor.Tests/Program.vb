@@ -44,17 +44,19 @@ Module Dialogs
     Sub Answer(ParamArray answers() As Action(Of Form))
         Dim queue As New Queue(Of Action(Of Form))(answers)
         Dim timer As New Timer With {.Interval = 50}
+        Dim answered As Form = Nothing
         Seen.Clear()
         AddHandler timer.Tick,
             Sub()
-                For Each f As Form In Application.OpenForms
-                    If f.Modal AndAlso f.Visible AndAlso queue.Count > 0 Then
-                        Seen.Add(f.Text & ": " & Message(f) & Texts(f))
-                        queue.Dequeue()(f)
-                        If queue.Count = 0 Then timer.Stop()
-                        Exit For
-                    End If
-                Next
+                ' The newest modal window is the one in front, e.g. a message box over a file dialog.
+                Dim shown = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
+                If shown Is Nothing OrElse shown Is answered Then Exit Sub
+                answered = shown
+                Seen.Add(shown.Text & ": " & Message(shown) & Texts(shown))
+                ' Answered after this tick returns, so that a window opened by the answer gets its turn.
+                Dim answer = queue.Dequeue()
+                shown.BeginInvoke(Sub() answer(shown))
+                If queue.Count = 0 Then timer.Stop()
             End Sub
         timer.Start()
     End Sub
