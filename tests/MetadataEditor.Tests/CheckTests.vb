@@ -2,14 +2,7 @@ Public Class CheckTests
     <Fact>
     Public Sub SimpleModeCheckSaysAllIsEnteredOnceRequiredFieldsAreFilled()
         Dim form = StartForm()
-        Dim page = SimplePage(form)
-        page.ucMetaDataName.txtText.Text = "A-1"
-        page.ucTxtTitle.txtText.Text = "作業A"
-        page.ucTxtYoyaku.txtText.Text = "要約"
-        page.ucDate.txtYear.Text = "2024" : page.ucDate.txtMonth.Text = "3" : page.ucDate.txtDay.Text = "5"
-        page.ucSosikimei.txtText.Text = "国土地理院"
-        page.UcTEL.txtText.Text = "029-864-1111"
-        page.UcCity1.txtText.Text = "茨城県つくば市"
+        FillSimple(form)
 
         Answer(Press("OK"))
         form.tsbCheck.PerformClick()

@@ -150,10 +150,7 @@ Public Class FileJobTests
     Public Sub UndoAndRedoAnEdit()
         Dim form = StartForm()
         Dim simple = SimplePage(form)
-        simple.ucTxtTitle.txtText.Focus()
-        simple.ucTxtTitle.txtText.Text = "作業A"
-        simple.ucMetaDataName.txtText.Focus()
-        Application.DoEvents()
+        TypeTitle(form)
         Assert.True(form.tsbUndo.Enabled)
         Assert.False(form.tsbRedo.Enabled)
 
@@ -173,11 +170,7 @@ Public Class FileJobTests
     <Fact>
     Public Sub ClosingAsksOnlyWhenThereAreUnsavedChanges()
         Dim form = StartForm()
-        Dim simple = SimplePage(form)
-        simple.ucTxtTitle.txtText.Focus()
-        simple.ucTxtTitle.txtText.Text = "作業A"
-        simple.ucMetaDataName.txtText.Focus()
-        Application.DoEvents()
+        TypeTitle(form)
 
         Answer(Press("No"))
         form.閉じるToolStripMenuItem2.PerformClick()

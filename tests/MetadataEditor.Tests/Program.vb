@@ -137,6 +137,15 @@ Module Files
         Return path
     End Function
 
+    ''' <summary>Types 作業名 on the simple page as a user does: focus in, type, focus out.</summary>
+    Sub TypeTitle(ByVal form As MetadataEditor.frm1)
+        Dim page = SimplePage(form)
+        page.ucTxtTitle.txtText.Focus()
+        page.ucTxtTitle.txtText.Text = "作業A"
+        page.ucMetaDataName.txtText.Focus()
+        Application.DoEvents()
+    End Sub
+
     ''' <summary>Fills the simple page so that its check passes.</summary>
     Sub FillSimple(ByVal form As MetadataEditor.frm1)
         Dim page = SimplePage(form)
