@@ -31,11 +31,12 @@ Partial Public Class clsFormPanels
         If parentNodeName <> "" Then
             ' Image indices as in frm1.SetTreeNodeImage: 2 all entered, 1 missing required input, 0 otherwise.
             Dim image As Integer = 0
-            If pCommon.isAllEntry = entryChildEventArgs.enmEntryChange.AllEntry Then
-                image = 2
-            ElseIf pCommon.isAllEntry = entryChildEventArgs.enmEntryChange.NotEntryChildExists Then
-                image = 1
-            End If
+            Select Case pCommon.isAllEntry
+                Case entryChildEventArgs.enmEntryChange.AllEntry
+                    image = 2
+                Case entryChildEventArgs.enmEntryChange.NotEntryChildExists
+                    image = 1
+            End Select
             _frm.tvNodes.Nodes(parentNodeName).Nodes.Add(pCommon.myName, pCommon.titleValue, image, image)
         End If
     End Sub
