@@ -216,8 +216,8 @@ Public Class ucPolygon
         _RowDatasY.Clear()
 
         For i As Integer = 0 To Me.DataGridView1.Rows.Count - 2
-            _RowDatasX.Add(i, Me.DataGridView1.Rows(i).Cells(CNST_COLNO_X).Value.ToString)
-            _RowDatasY.Add(i, Me.DataGridView1.Rows(i).Cells(CNST_COLNO_Y).Value.ToString)
+            _RowDatasX.Add(i, Convert.ToString(Me.DataGridView1.Rows(i).Cells(CNST_COLNO_X).Value))
+            _RowDatasY.Add(i, Convert.ToString(Me.DataGridView1.Rows(i).Cells(CNST_COLNO_Y).Value))
         Next
 
     End Sub

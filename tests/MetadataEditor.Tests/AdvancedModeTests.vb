@@ -91,4 +91,31 @@ Public Class AdvancedModeTests
         Assert.Equal("2011-10-21", systems.Uc参照系情報_参照系情報_パネル1.UcDateOnly1.currentNode.InnerText)
         form.Dispose()
     End Sub
+
+    <Fact>
+    Public Sub PointsTypedIntoThePolygonGridSurviveADeletedRowAndEndInTheNode()
+        Dim form = StartAdvanced()
+        Dim area = Area1(form)
+        form.tvNodes.SelectedNode = form.tvNodes.Nodes("データの整備範囲").Nodes(Page(Of MetadataEditor.ucデータの整備範囲_整備範囲の緯度経度)(form).myName)
+        area.tsb境界ポリゴン.PerformClick()
+        Dim grid = area.UcPolygon.DataGridView1
+        grid.Focus()
+        Dim type = Sub(row As Integer, column As Integer, text As String)
+                       grid.CurrentCell = grid.Rows(row).Cells(column)
+                       grid.BeginEdit(True)
+                       grid.EditingControl.Text = text
+                       grid.EndEdit()
+                   End Sub
+        type(0, 0, "140.0") : type(0, 1, "36.0") : type(1, 0, "140.1")
+
+        ' Under Mono, CancelEdit on the new row raises UserDeletedRow; the second row's Y is empty.
+        grid.CurrentCell = grid.Rows(grid.Rows.Count - 1).Cells(0)
+        grid.BeginEdit(True)
+        grid.CancelEdit()
+        Assert.Equal("140.0,36.0 140.1,", area.UcPolygon.currentNode.InnerText)
+
+        type(1, 1, "36.0") : type(2, 0, "140.1") : type(2, 1, "36.1")
+        Assert.Equal("140.0,36.0 140.1,36.0 140.1,36.1", area.UcPolygon.currentNode.InnerText)
+        form.Dispose()
+    End Sub
 End Class
