@@ -67,6 +67,7 @@ Public Class ucDate
             txtMonth.Text = dt1.Month.ToString("00")
             txtDay.Text = dt1.Day.ToString("00")
             dtpDate.Value = dt1
+            AddPropInput = True
         Else
             txtYear.Text = ""
             txtMonth.Text = ""

@@ -60,4 +60,27 @@ Public Class CheckTests
         Assert.Contains("保存しますか？", Seen(0))
         form.Dispose()
     End Sub
+
+    <Fact>
+    Public Sub AFileOpenedOnTheSimplePagePassesTheAdvancedCheck()
+        Dim path = TempPath("complete.xml")
+        Dim filled = StartAdvanced()
+        FillAdvanced(filled)
+        filled.tvNodes.SelectedNode = filled.tvNodes.Nodes("完了")
+        Answer(ChooseFile(path))
+        filled.btnOK.PerformClick()
+        filled.Dispose()
+
+        ' The advanced pages are built after the file is read, so the law fills its date before
+        ' the date control has its node.
+        Dim form = StartForm()
+        Answer(ChooseFile(path))
+        form.tsbOpen.PerformClick()
+        form.tsbMode.PerformClick()
+        Application.DoEvents()
+        Answer(Press("OK"))
+        form.tsbCheck.PerformClick()
+        Assert.Contains("メタデータは正しく入力されています。", Assert.Single(Seen))
+        form.Dispose()
+    End Sub
 End Class
