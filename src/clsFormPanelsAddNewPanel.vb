@@ -29,15 +29,9 @@ Partial Public Class clsFormPanels
         '簡易モードのパネルは詳細モードのチェック対象外
         pCommon.ControlEnabled = pageNo <> 0
         If parentNodeName <> "" Then
-            ' Image indices as in frm1.SetTreeNodeImage: 2 all entered, 1 missing required input, 0 otherwise.
-            Dim image As Integer = 0
-            Select Case pCommon.isAllEntry
-                Case entryChildEventArgs.enmEntryChange.AllEntry
-                    image = 2
-                Case entryChildEventArgs.enmEntryChange.NotEntryChildExists
-                    image = 1
-            End Select
-            _frm.tvNodes.Nodes(parentNodeName).Nodes.Add(pCommon.myName, pCommon.titleValue, image, image)
+            _frm.tvNodes.Nodes(parentNodeName).Nodes.Add(pCommon.myName, pCommon.titleValue)
+            'ツリーの画像は入力状態の変化と同じくfrm1が設定する
+            _frm.EntryChangeMessage(pCommon, New entryChildEventArgs(pCommon.isAllEntry))
         End If
     End Sub
 End Class
