@@ -50,21 +50,13 @@ Public Class frmCitySelect
         Me.Hide()
     End Sub
     ''' <summary>
-    ''' Suffixes are tried in this fixed order, and the split falls after the first hit: for
-    ''' "AB県CD", 県 is at index 2, giving "AB県" and "CD".
+    ''' The split falls after the first of 都, 道, 府 or 県 from the third character on, as every
+    ''' prefecture name has two or three characters before its suffix: "京都府京都市" gives "京都府"
+    ''' and "京都市".
     ''' </summary>
     Private Sub setValue(ByVal value As String)
         Dim lastCharaIndex As Integer = -1
-        lastCharaIndex = value.IndexOf("都")
-        If lastCharaIndex = -1 Then
-            lastCharaIndex = value.IndexOf("道")
-        End If
-        If lastCharaIndex = -1 Then
-            lastCharaIndex = value.IndexOf("府")
-        End If
-        If lastCharaIndex = -1 Then
-            lastCharaIndex = value.IndexOf("県")
-        End If
+        lastCharaIndex = value.IndexOfAny("都道府県".ToCharArray, Math.Min(2, value.Length))
         If lastCharaIndex = -1 Then
             _value = ""
             Exit Sub

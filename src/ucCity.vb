@@ -67,15 +67,13 @@ Public Class ucCity
     End Sub
 
     ''' <summary>
-    ''' Returns the text up to and including the first of 都, 道, 府 or 県, tried in that order, e.g.
-    ''' "神奈川県横浜市" gives "神奈川県". With none of them the whole text is returned.
+    ''' Returns the text up to and including the first of 都, 道, 府 or 県 from the third character
+    ''' on, e.g. "神奈川県横浜市" gives "神奈川県" and "京都府京都市" gives "京都府". With none of them
+    ''' the whole text is returned.
     ''' </summary>
     Public Overrides Function getValue() As String
         Dim index As Integer = -1
-        index = Me.txtText.Text.IndexOf("都")
-        If index = -1 Then index = Me.txtText.Text.IndexOf("道")
-        If index = -1 Then index = Me.txtText.Text.IndexOf("府")
-        If index = -1 Then index = Me.txtText.Text.IndexOf("県")
+        index = Me.txtText.Text.IndexOfAny("都道府県".ToCharArray, Math.Min(2, Me.txtText.Text.Length))
 
         If index = -1 Then
             Return Me.txtText.Text
@@ -130,11 +128,14 @@ Public Class ucCity
                 If TypeOf objControl Is Form Then
                     ' The last form found, the outermost one, becomes the picker's owner.
                     objTopForm = CType(objControl, Form)
-                    ' The picker is repositioned whenever any enclosing form moves.
+                    ' The picker is repositioned whenever any enclosing form moves. Leaving the field
+                    ' hides the picker without letting go, so the handler is taken off first.
+                    RemoveHandler CType(objControl, Form).LocationChanged, AddressOf formLocationChanged
                     AddHandler CType(objControl, Form).LocationChanged, AddressOf formLocationChanged
                 End If
                 objControl = objControl.Parent
             End While
+            RemoveHandler _frmCity.OnChangeValue, AddressOf cityFormChangeValueEvent
             AddHandler _frmCity.OnChangeValue, AddressOf cityFormChangeValueEvent
             setLocation()
             _frmCity.setCodeList(_codeList)

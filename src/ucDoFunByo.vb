@@ -19,7 +19,7 @@ Public Class ucDoFunByo
     Private _min As Double
     Private _max As Double
 
-    Private _preValue As String
+    Private _preValue As String = ""
 
 #End Region
 
@@ -130,16 +130,18 @@ Public Class ucDoFunByo
         If minusStat = True Then
             Do_ *= -1
         End If
+        ' Below one degree the sign stands alone in the degrees, e.g. -0.5 gives "-0" 30 0.
+        Dim DoString As String = If(minusStat AndAlso Do_ = 0, "-0", Do_.ToString)
 
-        If IsOKHani(Do_.ToString, Fun.ToString, Byo.ToString) = True Then
+        If IsOKHani(DoString, Fun.ToString, Byo.ToString) = True Then
 
-            txtDo.Text = Do_.ToString
+            txtDo.Text = DoString
             txtFun.Text = Fun.ToString
             txtByo.Text = Byo.ToString
 
             txtDo.SelectionStart = txtDo.Text.Length
             '初期設定後に度分秒を自動切換えするため追加
-            _do = Math.Round(GetValue(Do_.ToString, Fun.ToString, Byo.ToString), 8, MidpointRounding.AwayFromZero)
+            _do = Math.Round(GetValue(DoString, Fun.ToString, Byo.ToString), 8, MidpointRounding.AwayFromZero)
             RaiseEvent ChangeValue()
 
         End If
@@ -198,11 +200,11 @@ Public Class ucDoFunByo
             End If
         End If
 
-        ' For negative degrees the minutes and seconds are subtracted, so the whole angle is
-        ' negative. For example, -35 degrees 30 minutes gives -35.5.
-        If Do_ >= 0 Then
+        ' For negative degrees, "-0" included, the minutes and seconds are subtracted, so the whole
+        ' angle is negative. For example, -35 degrees 30 minutes gives -35.5.
+        If Do_ >= 0 AndAlso Not DoString.StartsWith("-") Then
             TotalValue = CDbl(Do_) + CDbl(Fun) / 60 + CDbl(Byo) / (60 ^ 2)
-        ElseIf Do_ < 0 Then
+        Else
             TotalValue = CDbl(Do_) - CDbl(Fun) / 60 - CDbl(Byo) / (60 ^ 2)
         End If
 
@@ -238,9 +240,9 @@ Public Class ucDoFunByo
             Return 0
         End If
 
-        If Do_ >= 0 Then
+        If Do_ >= 0 AndAlso Not DoString.StartsWith("-") Then
             TotalValue = CDbl(Do_) + CDbl(Fun) / 60 + CDbl(Byo) / (60 ^ 2)
-        ElseIf Do_ < 0 Then
+        Else
             TotalValue = CDbl(Do_) - CDbl(Fun) / 60 - CDbl(Byo) / (60 ^ 2)
         End If
 
@@ -371,9 +373,9 @@ Public Class ucDoFunByo
                     txtFun.SelectionStart = txtFun.Text.Length
                 End If
             Else
-                ' Without a minus sign, the field counts as full one character earlier, because
-                ' MaxLength may include a place for the sign.
-                If txtDo.MaxLength - 1 = txtDo.Text.Length Then
+                ' Without a minus sign, the field counts as full one character earlier when
+                ' MaxLength includes a place for the sign.
+                If txtDo.MaxLength - If(_useMinus, 1, 0) = txtDo.Text.Length Then
                     txtFun.Focus()
                     txtFun.SelectionStart = txtFun.Text.Length
                 End If

@@ -95,16 +95,17 @@ Public Class ucNumberText
         
         ' Drops the last character until the rest parses and lies within the limits, or is empty.
         ' With a max of 100, pasting "1005" leaves "100". A lone "-" survives only when 0 is in
-        ' range, because a failed TryParse leaves the number at 0.
+        ' range, because a failed TryParse leaves the number at 0. Below a minimum above 1, a
+        ' number from 1 up is kept, so that the digits of a valid one can be typed in turn.
         Do While value.Length <> 0
             Dim w1 As Double
             Dim w2 As Integer
             If _valueType = enmNumberTextValueType.nmDouble AndAlso (Double.TryParse(value, w1) Or value = "-") Then
-                If _minValue <= w1 And w1 <= _maxValue Then
+                If (_minValue <= w1 Or 1 <= w1) And w1 <= _maxValue Then
                     Exit Do
                 End If
             ElseIf _valueType = enmNumberTextValueType.nmInteger AndAlso (Integer.TryParse(value, w2) Or value = "-") Then
-                If _minValue <= w2 And w2 <= _maxValue Then
+                If (_minValue <= w2 Or 1 <= w2) And w2 <= _maxValue Then
 
                     Exit Do
                 End If
@@ -144,7 +145,10 @@ Public Class ucNumberText
         If Me.currentNode IsNot Nothing Then
             txtText.Text = Me.currentNode.InnerText
         Else
+            ' Cleared without TextChanged, which would create an element nobody entered.
+            _isClear = True
             txtText.Text = ""
+            _isClear = False
             MyBase.AddPropInput = False
         End If
     End Sub

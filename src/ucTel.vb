@@ -29,7 +29,10 @@ Public Class ucTel
         If Not Me.currentNode Is Nothing Then
             Me.txtText.Text = Me.currentNode.InnerText
         Else
+            ' Cleared without TextChanged, which would create an element nobody entered.
+            _isClear = True
             txtText.Text = ""
+            _isClear = False
             AddPropInput = False
         End If
 
@@ -43,7 +46,7 @@ Public Class ucTel
             If Me.currentNode Is Nothing Then Return
             txtText.Text = AddPropInitializeValue
             currentNode.InnerText = txtText.Text
-            AddPropInput = True
+            AddPropInput = (txtText.Text <> "")
         End If
     End Sub
     Public Overrides Function getValue() As String

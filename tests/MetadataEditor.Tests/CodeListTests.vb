@@ -35,6 +35,12 @@ Public Class CodeListTests
         Assert.Equal("東京都千代田区", city.txtText.Text)
         Assert.Equal("東京都千代田区", city.currentNode.InnerText)
         Assert.Equal("東京都", city.getValue())
+
+        ' 京都府 holds 都 before its own suffix.
+        picker.textValue = "京都府京都市"
+        Assert.Equal("京都府京都市", picker.textValue)
+        city.txtText.Text = "京都府京都市"
+        Assert.Equal("京都府", city.getValue())
         form.Dispose()
     End Sub
 

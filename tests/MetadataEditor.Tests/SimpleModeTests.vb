@@ -42,10 +42,14 @@ Public Class SimpleModeTests
     Public Sub DegreesMinutesAndSecondsGoIntoTheBoundsAsDecimalDegrees()
         Dim form = StartForm()
         Dim page = SimplePage(form)
+        page.ucWest.txtText.Text = "-0.5"
+        Dim westShown = ""
         Answer(Sub(f)
                    Dim input = DirectCast(f, MetadataEditor.frmDoFunByoInput)
+                   westShown = input.UcDoFunByoW.txtDo.Text & " " & input.UcDoFunByoW.txtFun.Text
                    input.UcDoFunByoE.txtDo.Text = "139" : input.UcDoFunByoE.txtFun.Text = "30" : input.UcDoFunByoE.txtByo.Text = "36"
                    input.UcDoFunByoN.txtDo.Text = "35" : input.UcDoFunByoN.txtFun.Text = "45"
+                   input.UcDoFunByoS.txtDo.Text = "-0" : input.UcDoFunByoS.txtFun.Text = "15"
                    input.btnOK.PerformClick()
                End Sub)
         page.ucEast.txtText.Focus()
@@ -54,7 +58,10 @@ Public Class SimpleModeTests
         Assert.Single(Seen)
         Assert.Equal("139.51", page.ucEast.currentNode.InnerText)
         Assert.Equal("35.75", page.ucNorth.currentNode.InnerText)
-        Assert.Equal("", page.ucWest.txtText.Text)
+        ' Below one degree the sign stands in the degrees alone.
+        Assert.Equal("-0 30", westShown)
+        Assert.Equal("-0.5", page.ucWest.currentNode.InnerText)
+        Assert.Equal("-0.25", page.ucSouth.currentNode.InnerText)
         form.Dispose()
     End Sub
 End Class
