@@ -55,9 +55,9 @@ Public Class clsDefaultValidater
                 ' containers are skipped.
                 If Not DirectCast(childControl, ucControlCommon).AddPropInput AndAlso DirectCast(childControl, ucControlCommon).AddPropMustPictureVisible AndAlso childControl.Visible Then
                     ' Key is Y then X, padded to five digits, so string order matches
-                    ' top-to-bottom then left-to-right. For example Y=120, X=35 gives
-                    ' "00120-00035". Two controls at the same position make Add throw.
-                    Me._checkControls.Add(childControl.Location.Y.ToString("00000") & "-" & childControl.Location.X.ToString("00000"), DirectCast(childControl, ucControlCommon))
+                    ' top-to-bottom then left-to-right, then the order found. For example Y=120,
+                    ' X=35 as the third control gives "00120-00035-00002".
+                    Me._checkControls.Add(childControl.Location.Y.ToString("00000") & "-" & childControl.Location.X.ToString("00000") & "-" & Me._checkControls.Count.ToString("00000"), DirectCast(childControl, ucControlCommon))
                 End If
             End If
             '子コントロールを再起処理

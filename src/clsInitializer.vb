@@ -196,6 +196,7 @@ Public Class clsInitializer
             End If
 
         End While
+        textParser.Close()
 
         Return result
 
@@ -223,6 +224,7 @@ Public Class clsInitializer
                 result.Add(tmpLine(0), tmpLine(1))
             End If
         End While
+        textParser.Close()
 
         Return result
 
@@ -252,6 +254,7 @@ Public Class clsInitializer
                 _initDatas.Add(initData.no, initData)
             End If
         End While
+        textParser.Close()
         Return True
 
     End Function

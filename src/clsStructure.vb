@@ -136,10 +136,10 @@ Public Class initData
                     Case 0
                         ._NO = valueLine(index)
                     Case 1
-                        ' The prefix and the one character after it are dropped, so a value equal
-                        ' to the bare prefix has nothing left to take.
+                        ' The prefix and the one character after it are dropped; a value equal
+                        ' to the bare prefix leaves the field empty.
                         If valueLine(index).StartsWith("メタデータ") Then
-                            ._XMLTagJapanese = valueLine(index).Substring("メタデータ".Length + 1)
+                            ._XMLTagJapanese = valueLine(index).Substring(Math.Min("メタデータ".Length + 1, valueLine(index).Length))
                         Else
                             ._XMLTagJapanese = valueLine(index)
                         End If
@@ -151,7 +151,7 @@ Public Class initData
                         ._Description = valueLine(index)
                     Case 5
                         If valueLine(index).StartsWith("MD_Metadata") Then
-                            ._XMLTag = valueLine(index).Substring("MD_Metadata".Length + 1)
+                            ._XMLTag = valueLine(index).Substring(Math.Min("MD_Metadata".Length + 1, valueLine(index).Length))
                         Else
                             ._XMLTag = valueLine(index)
                         End If

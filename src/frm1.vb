@@ -26,7 +26,7 @@ Public Class frm1
                 '次にまず該当ノードをすべてのノードから検索します
                 '抽出できなければ何もしない
                 tree = Me.tvNodes.Nodes.Find(MyArgPanel.parentPage, True)
-                If tree Is Nothing Then
+                If tree.Length = 0 Then
                 Else
                     node = tree(0).Nodes.Find(MyArgPanel.Name, False)
                     'とりあえず既存のものはツリービューから削除
@@ -231,7 +231,7 @@ Public Class frm1
     Private Sub frm1_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Confirmation is asked only when unsaved history exists. Answering No keeps the form
         ' open.
-        If _clsRecord.hasRecord AndAlso Windows.Forms.MessageBox.Show("編集中の内容は保存されていません。終了してよろしいですか？", "確認", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = Windows.Forms.DialogResult.No Then
+        If _clsRecord IsNot Nothing AndAlso _clsRecord.hasRecord AndAlso Windows.Forms.MessageBox.Show("編集中の内容は保存されていません。終了してよろしいですか？", "確認", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = Windows.Forms.DialogResult.No Then
             e.Cancel = True
         End If
     End Sub
@@ -490,6 +490,7 @@ Public Class frm1
                 pnlPanel.Focus()
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.ToString, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
     End Sub
 
@@ -545,11 +546,11 @@ Public Class frm1
             ' multiple of 10, which cuts repaints. Other scroll types always fall through to the
             ' move below, so the final position is still applied.
             If e.NewValue Mod 10 = 0 Then
-                _panels.CurrentPanel.Location = New Point(0, -1 * Me.VScrollBar1.Value)
+                _panels.CurrentPanel.Location = New Point(0, -1 * e.NewValue)
             End If
             Exit Sub
         End If
-        _panels.CurrentPanel.Location = New Point(0, -1 * Me.VScrollBar1.Value)
+        _panels.CurrentPanel.Location = New Point(0, -1 * e.NewValue)
     End Sub
 
     Private Sub frm1_ResizeBegin(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ResizeBegin
@@ -571,8 +572,9 @@ Public Class frm1
         ' scroll bar is still shown.
         If _panels.CurrentPanel.MinimumSize.Height >= pnlPanel.Height Then
             ' The scroll range is the part of the panel's minimum height that does not fit. For
-            ' example, a minimum height of 1495 in a 495 pixel pnlPanel gives a Maximum of 1000, a
-            ' LargeChange of 200 and a SmallChange of 100.
+            ' example, a minimum height of 1495 in a 495 pixel pnlPanel gives a LargeChange of 200,
+            ' a SmallChange of 100 and a Maximum of 1199, so that the highest value a user can
+            ' scroll to, Maximum - LargeChange + 1, is 1000.
             Me.VScrollBar1.Maximum = (_panels.CurrentPanel.MinimumSize.Height - pnlPanel.Height)
             Me.VScrollBar1.Value = 0
             ' Integer division; the step sizes never drop below 1.
@@ -586,6 +588,7 @@ Public Class frm1
             Else
                 Me.VScrollBar1.SmallChange = 1
             End If
+            Me.VScrollBar1.Maximum += Me.VScrollBar1.LargeChange - 1
             pnlScrollBar.Width = 18
             _panels.CurrentPanel.Location = New Point(0, 0)
         Else

@@ -6,7 +6,7 @@
 Public Class ucComboBox
 
     Private _isClear As Boolean
-    Private _style As ComboBoxStyle
+    Private _style As ComboBoxStyle = ComboBoxStyle.DropDown
     Private _codeList As IList(Of Code)
     Private _parentValue As DependentParentValue
     Private _isShowCode As Boolean = True
@@ -40,6 +40,8 @@ Public Class ucComboBox
             Return _parentValue
         End Get
         Set(ByVal value As DependentParentValue)
+            ' The former parent's event is let go before the new one is taken.
+            If _parentValue IsNot Nothing Then RemoveHandler _parentValue.parentControl.EntryChange, AddressOf parentChange
             _parentValue = value
 
             If _parentValue Is Nothing Then
@@ -183,12 +185,17 @@ Public Class ucComboBox
             Next
 
 
-            ' Text outside the list can only be shown by the editable styles; a DropDownList keeps
-            ' whatever selection it had.
+            ' Text outside the list can only be shown by the editable styles; a DropDownList shows
+            ' no selection and the field counts as not entered.
             If Not chk AndAlso cmbCombo.DropDownStyle <> ComboBoxStyle.DropDownList Then
 
                 Me.cmbCombo.Text = node
 
+            ElseIf Not chk Then
+                _isClear = True
+                cmbCombo.SelectedIndex = -1
+                _isClear = False
+                AddPropInput = False
             End If
 
         End If

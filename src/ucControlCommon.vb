@@ -146,10 +146,9 @@ Public Class ucControlCommon
         Set(ByVal value As Boolean)
             _picVisible = value
             changeLocation()
-            picMust.Visible = _picVisible
-            ' Both icons share location (0,0). picMust was added first, so it is drawn on top
-            ' while both are visible.
-            picMustOK.Visible = _picVisible
+            ' Both icons share location (0,0); the one for the input state is shown.
+            picMust.Visible = _picVisible AndAlso Not _inputOK
+            picMustOK.Visible = _picVisible AndAlso _inputOK
         End Set
         Get
             Return _picVisible
@@ -209,15 +208,15 @@ Public Class ucControlCommon
     End Property
 
     ''' <summary>
-    ''' The setter always raises EntryChange, even when the value is unchanged. It also shows one of
-    ''' the two icons regardless of AddPropMustPictureVisible.
+    ''' The setter always raises EntryChange, even when the value is unchanged. It shows one of the
+    ''' two icons when AddPropMustPictureVisible is set.
     ''' </summary>
     <Browsable(False)> _
     Property AddPropInput() As Boolean
         Set(ByVal value As Boolean)
             _inputOK = value
-            picMust.Visible = Not _inputOK
-            picMustOK.Visible = _inputOK
+            picMust.Visible = _picVisible AndAlso Not _inputOK
+            picMustOK.Visible = _picVisible AndAlso _inputOK
             RaiseEvent EntryChange(Me, New entryEventArgs(_inputOK))
 
         End Set
@@ -282,9 +281,11 @@ Public Class ucControlCommon
 
         If _xmlGroupTag <> "" Then
             parentNode = getGrouptTagNode(_xmlGroupTag, _xmlDoc.namespaceManager)
-            ' If the numbered group is missing, the sub returns before _currentNode is assigned,
-            ' so any earlier node is kept.
-            If parentNode Is Nothing Then Exit Sub
+            ' If the numbered group is missing, no node is held until createXMLNode makes one.
+            If parentNode Is Nothing Then
+                _currentNode = Nothing
+                Exit Sub
+            End If
 
             ' The tag must start with the group tag plus "/". For group "a/b" and tag "a/b/c/d"
             ' this leaves "c/d". A shorter tag makes Substring throw.

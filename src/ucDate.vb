@@ -13,6 +13,8 @@ Public Class ucDate
             Return _parentValue
         End Get
         Set(ByVal Value As DependentParentValue)
+            ' The former parent's event is let go before the new one is taken.
+            If _parentValue IsNot Nothing Then RemoveHandler _parentValue.parentControl.EntryChange, AddressOf parentChange
             _parentValue = Value
             ' Setting Nothing subscribes to no parent event.
             If _parentValue Is Nothing = True Then

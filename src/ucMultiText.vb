@@ -121,8 +121,8 @@ Public Class ucMultiText
         ' With level 1 and a value element <b> under <a>, beforeXPath becomes "b". The rows then
         ' map to the elements matched for <a>, each holding its value in a b child.
         For i As Integer = 1 To Me._repeatLevel
-            beforeXPath &= "/" & parentNode.Name
-            parentNode = Me.currentNode.ParentNode
+            beforeXPath = "/" & parentNode.Name & beforeXPath
+            parentNode = parentNode.ParentNode
         Next
         If beforeXPath <> "" Then
             beforeXPath = beforeXPath.Substring(1)
@@ -212,15 +212,14 @@ Public Class ucMultiText
             ' itself contain a comma.
             Dim values() As String = MyBase.AddPropInitializeValue.Split(","c)
             AddPropRowCount = values.GetUpperBound(0) + 1
-            ' The row count setter already reset the rows to "". They are cleared again here so
-            ' they can be filled with the given values.
+            ' Binding again pads the document to the new row count. The rows are then cleared
+            ' again so they can be filled with the given values.
+            Me.setXMLNode(MyBase.AddPropXMLDoc)
             _RowDatas.Clear()
             For i As Integer = 0 To values.GetUpperBound(0)
                 _RowDatas.Add(i, values(i))
             Next
             setRowDatasToDataGridView()
-            ' setNodes indexes _currentNodes by row, so it must hold at least as many elements as
-            ' there are values.
             setNodes()
         End If
     End Sub
@@ -264,6 +263,8 @@ Public Class ucMultiText
 
         ' Both columns are text box columns, so the editing control is a TextBox.
         Me._DataGridText = CType(e.Control, TextBox)
+        ' The grid reuses one editing box, so the handler is taken off before it is added.
+        RemoveHandler Me._DataGridText.TextChanged, AddressOf DataGridTextChanged
         AddHandler Me._DataGridText.TextChanged, New EventHandler(AddressOf DataGridTextChanged)
     End Sub
 

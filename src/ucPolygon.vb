@@ -175,6 +175,8 @@ Public Class ucPolygon
 
         ' The cast holds because both columns are text box columns.
         _DataGridText = DirectCast(e.Control, TextBox)
+        ' The grid reuses one editing box, so the handler is taken off before it is added.
+        RemoveHandler _DataGridText.TextChanged, AddressOf DataGridTextChanged
         AddHandler _DataGridText.TextChanged, AddressOf DataGridTextChanged
 
     End Sub
@@ -208,7 +210,7 @@ Public Class ucPolygon
 
     ''' <summary>
     ''' Rebuilds the dictionaries from the grid so the keys are contiguous again after a row is
-    ''' deleted from the middle. Count - 2 skips the new-row placeholder.
+    ''' deleted from the middle, then the node. Count - 2 skips the new-row placeholder.
     ''' </summary>
     Private Sub DataGridView1_UserDeletedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles DataGridView1.UserDeletedRow
 
@@ -219,6 +221,7 @@ Public Class ucPolygon
             _RowDatasX.Add(i, Convert.ToString(Me.DataGridView1.Rows(i).Cells(CNST_COLNO_X).Value))
             _RowDatasY.Add(i, Convert.ToString(Me.DataGridView1.Rows(i).Cells(CNST_COLNO_Y).Value))
         Next
+        setNodes()
 
     End Sub
 
@@ -228,8 +231,8 @@ Public Class ucPolygon
     ''' </summary>
     Private Sub DataGridTextChanged(ByVal sender As Object, ByVal e As EventArgs)
 
-        ' Without a selected cell there is no row to store the text in.
-        If (Me.DataGridView1.SelectedCells.Count = 0) Then Return
+        ' Without a current cell there is no row to store the text in.
+        If (Me.DataGridView1.CurrentCell Is Nothing) Then Return
 
         Dim iErrCheck As Double
         Dim inputTemp As String = _DataGridText.Text
@@ -244,17 +247,18 @@ Public Class ucPolygon
         ' Reassigning Text does not keep the caret, so it is put back at the end.
         _DataGridText.SelectionStart = inputTemp.Length
 
-        ' The first keystroke in a new row creates both keys together, so X and Y stay paired.
-        If (Not _RowDatasX.ContainsKey(Me.DataGridView1.SelectedCells(0).RowIndex)) Then
-            _RowDatasX.Add(Me.DataGridView1.SelectedCells(0).RowIndex, "")
-            _RowDatasY.Add(Me.DataGridView1.SelectedCells(0).RowIndex, "")
-        End If
+        ' The first keystroke in a new row creates both keys together, so X and Y stay paired. Rows
+        ' above it that hold no key, such as an empty last row dropped on leaving, get empty ones.
+        Do While (Not _RowDatasX.ContainsKey(Me.DataGridView1.CurrentCell.RowIndex))
+            _RowDatasX.Add(_RowDatasX.Count, "")
+            _RowDatasY.Add(_RowDatasY.Count, "")
+        Loop
 
-        If (Me.DataGridView1.SelectedCells(0).ColumnIndex = CNST_COLNO_X) Then
-            _RowDatasX(Me.DataGridView1.SelectedCells(0).RowIndex) = _DataGridText.Text
+        If (Me.DataGridView1.CurrentCell.ColumnIndex = CNST_COLNO_X) Then
+            _RowDatasX(Me.DataGridView1.CurrentCell.RowIndex) = _DataGridText.Text
 
         Else
-            _RowDatasY(Me.DataGridView1.SelectedCells(0).RowIndex) = _DataGridText.Text
+            _RowDatasY(Me.DataGridView1.CurrentCell.RowIndex) = _DataGridText.Text
 
         End If
         setNodes()

@@ -69,15 +69,15 @@ Public Class ucSelect
 #Region "dependence Properties"
     ''' <summary>
     ''' Call after the control is placed on its form. The loop climbs to the top-level control, and
-    ''' _panel ends as the outermost ucPanelCommon above this control, or Nothing. The search then
-    ''' covers the whole form.
+    ''' _panel ends as the nearest ucPanelCommon above this control, as getUcPanel finds for the
+    ''' others, or Nothing. The search then covers the whole form.
     ''' </summary>
     Public Sub setControlList()
 
         _panel = Nothing
         Dim countParent As System.Windows.Forms.Control = Me
         Do Until countParent.Parent Is Nothing
-            If TypeOf countParent.Parent Is ucPanelCommon Then
+            If _panel Is Nothing AndAlso TypeOf countParent.Parent Is ucPanelCommon Then
                 _panel = CType(countParent.Parent, ucPanelCommon)
             End If
             countParent = countParent.Parent

@@ -11,10 +11,10 @@ Public Class ucZahyoHorei
         ' Rows 0 to 2 exist only because three rows were added above; another datum needs a larger
         ' count.
         Me.DataGridView1.Rows(0).Cells(0).Value = "JGD2011"
-        Me.DataGridView1.Rows(0).Cells(1).Value = "2011年（平成24年）10月21日改正の測量法施行令（昭和24年政令第322号）"
+        Me.DataGridView1.Rows(0).Cells(1).Value = "2011年（平成23年）10月21日改正の測量法施行令（昭和24年政令第322号）"
 
         Me.DataGridView1.Rows(1).Cells(0).Value = "JGD2000"
-        Me.DataGridView1.Rows(1).Cells(1).Value = "2001年（平成14年）12月28日改正の測量法施行令（昭和24年政令第322号）"
+        Me.DataGridView1.Rows(1).Cells(1).Value = "2001年（平成13年）12月28日改正の測量法施行令（昭和24年政令第322号）"
 
         ' The TD law text spans two lines, which Column2's wrapping shows; with scroll bars off,
         ' the fixed height must fit it.

@@ -10,7 +10,7 @@ Public Class ucお問合せ先_メタデータのお問合せ先_パネル
             Return _isBorderPaint
         End Get
         Set(ByVal value As Boolean)
-            _isBorderPaint = False
+            _isBorderPaint = value
         End Set
     End Property
 

@@ -27,6 +27,22 @@ Public Class AdvancedModeTests
     End Sub
 
     <Fact>
+    Public Sub TheBottomOfAPageTallerThanTheWindowCanBeScrolledTo()
+        Dim form = StartAdvanced()
+        form.Size = form.MinimumSize
+        Application.DoEvents()
+        Dim area = Page(Of MetadataEditor.ucデータの整備範囲_整備範囲の緯度経度)(form)
+        form.tvNodes.SelectedNode = form.tvNodes.Nodes("データの整備範囲").Nodes(area.myName)
+        Application.DoEvents()
+
+        Dim overflow = area.MinimumSize.Height - form.pnlPanel.Height
+        Assert.True(overflow > 0)
+        ' A user can move a scroll bar up to Maximum - LargeChange + 1.
+        Assert.Equal(overflow, form.VScrollBar1.Maximum - form.VScrollBar1.LargeChange + 1)
+        form.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub TickingAnOptionalPageAddsItsNodeAndUntickingRemovesIt()
         Dim form = StartAdvanced()
         Dim choose = Page(Of MetadataEditor.uc概要_その他)(form)
@@ -116,6 +132,20 @@ Public Class AdvancedModeTests
 
         type(1, 1, "36.0") : type(2, 0, "140.1") : type(2, 1, "36.1")
         Assert.Equal("140.0,36.0 140.1,36.0 140.1,36.1", area.UcPolygon.currentNode.InnerText)
+
+        ' A point typed into the new row goes again with the row when the edit is cancelled.
+        grid.CurrentCell = grid.Rows(3).Cells(0)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = "140.2"
+        grid.CancelEdit()
+        Assert.Equal("140.0,36.0 140.1,36.0 140.1,36.1", area.UcPolygon.currentNode.InnerText)
+
+        ' A last row emptied and left is dropped from the node; a row typed below it still lands.
+        type(3, 0, "1") : type(3, 0, "")
+        area.UcZahyokei2.cmbCombo.Focus() : Application.DoEvents()
+        grid.Focus() : Application.DoEvents()
+        type(4, 0, "140.2") : type(4, 1, "36.2")
+        Assert.Equal("140.0,36.0 140.1,36.0 140.1,36.1 , 140.2,36.2", area.UcPolygon.currentNode.InnerText)
         form.Dispose()
     End Sub
 End Class
