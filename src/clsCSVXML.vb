@@ -178,6 +178,8 @@ Public Class clsCSVXML
             End If
 
         Catch ex As Exception
+            ' The caller reports the failure; the file may hold part of the rows.
+            Throw
         End Try
 
     End Sub
@@ -204,10 +206,11 @@ Public Class clsCSVXML
 
                 If newTag & "/" & pNode.Name = "MD_Metadata/identificationInfo/MD_DataIdentification/abstract" Then
                     ' Code page 932 is Shift_JIS, the encoding getCsvDatas reads with. The
-                    ' abstract row also gets addYoyakuText appended.
-                    File.AppendAllText(outputFileName, newTag & "/" & pNode.Name & "," & thisdata.xmlTagJapanese & ",""" & pNode.InnerText & addYoyakuText & """" & System.Environment.NewLine, System.Text.Encoding.GetEncoding(932))
+                    ' abstract row also gets addYoyakuText appended. The value is quoted, with a
+                    ' quote inside it doubled.
+                    File.AppendAllText(outputFileName, newTag & "/" & pNode.Name & "," & thisdata.xmlTagJapanese & ",""" & (pNode.InnerText & addYoyakuText).Replace("""", """""") & """" & System.Environment.NewLine, System.Text.Encoding.GetEncoding(932))
                 Else
-                    File.AppendAllText(outputFileName, newTag & "/" & pNode.Name & "," & thisdata.xmlTagJapanese & ",""" & pNode.InnerText & """" & System.Environment.NewLine, System.Text.Encoding.GetEncoding(932))
+                    File.AppendAllText(outputFileName, newTag & "/" & pNode.Name & "," & thisdata.xmlTagJapanese & ",""" & pNode.InnerText.Replace("""", """""") & """" & System.Environment.NewLine, System.Text.Encoding.GetEncoding(932))
                 End If
 
             Else
@@ -320,8 +323,7 @@ Public Class clsCSVXML
 
         Try
             If File.Exists(fileName) = False Then
-                ' Nothing is returned only for a missing file. If a read fails, the rows parsed
-                ' before the failure are returned.
+                ' Nothing is returned for a missing file and for one that cannot be read whole.
                 Return Nothing
             End If
 
@@ -349,8 +351,10 @@ Public Class clsCSVXML
                 tempCsvData.sameTagNo = results.FindTagData(tempCsvData.OriginXMLTag).Count + 1
                 results.dataList.Add(tempCsvData)
             End While
+            parser.Close()
 
         Catch ex As Exception
+            Return Nothing
         End Try
 
         Return results

@@ -581,12 +581,9 @@ Public Class clsRecordValueUcCheckedListBox
             If _checkNo.Count <> CType(recordValue, clsRecordValueUcCheckedListBox).CheckNo.Count Then
                 Return False
             Else
-                ' Membership is checked against the other record's control as it is now, not
-                ' against that record's stored CheckNo.
-                Dim clb As CheckedListBox = CType(recordValue.currentUcControl, ucCheckedListBox).clbList
                 Dim i As Integer
                 For Each i In _checkNo
-                    If Not clb.GetItemChecked(i) Then
+                    If Not CType(recordValue, clsRecordValueUcCheckedListBox).CheckNo.Contains(i) Then
                         Return False
                     End If
                 Next

@@ -62,6 +62,8 @@ Public Class clsSurveyXML
                 sokuryoJyoholoaded = True
             End If
         End While
+        sr.Close()
+        Return True
     End Function
 
     ''' <summary>

@@ -28,7 +28,8 @@ Public MustInherit Class clsValidateBase
         ' isDefault chooses which of the two failure captions is shown.
         form.lblKihonNG.Visible = _isDefault
         form.lblSyosaiNG.Visible = Not _isDefault
-        Return form.ShowDialog(parentForm)
+        ValidateWithForm = form.ShowDialog(parentForm)
+        form.Dispose()
     End Function
 
     Public Property isDefault() As Boolean

@@ -196,10 +196,10 @@ Public Class clsXmlDocment
                 targetNode = xmlDoc.SelectSingleNode(getTagWithPrefix("MD_Metadata/identificationInfo/MD_DataIdentification/abstract"), _namespaceManager)
                 ' Strips the fixed JGD2011 sentence that AddYoyakuText appends on save, so
                 ' repeated load and save does not stack it. The first Replace removes it together
-                ' with the line break AddYoyakuText put before it. The second removes it when it
-                ' is the whole text. Replace removes every occurrence, not only the trailing one.
+                ' with the line break AddYoyakuText put before it, which the parser reads as a
+                ' line feed alone. The second removes it when it is the whole text. Replace removes every occurrence, not only the trailing one.
                 If targetNode IsNot Nothing AndAlso targetNode.InnerText.EndsWith("座標参照系の測地原子はJGD2011を指定する。JGD2011は、平成23年10月21日時点の測量法施行令（昭和24年政令第322号）第2条及び第3条を典拠とする。") Then
-                    targetNode.InnerText = targetNode.InnerText.Replace(Environment.NewLine + "座標参照系の測地原子はJGD2011を指定する。JGD2011は、平成23年10月21日時点の測量法施行令（昭和24年政令第322号）第2条及び第3条を典拠とする。", "").Replace( _
+                    targetNode.InnerText = targetNode.InnerText.Replace(vbLf + "座標参照系の測地原子はJGD2011を指定する。JGD2011は、平成23年10月21日時点の測量法施行令（昭和24年政令第322号）第2条及び第3条を典拠とする。", "").Replace( _
                         "座標参照系の測地原子はJGD2011を指定する。JGD2011は、平成23年10月21日時点の測量法施行令（昭和24年政令第322号）第2条及び第3条を典拠とする。", "")
                 End If
                 Windows.Forms.Cursor.Current = Cursors.Default
@@ -361,6 +361,7 @@ Public Class clsXmlDocment
         targetXmlDoc.Save(tempXML)
         printWindow.WebBrowser1.Navigate(tempXML)
         printWindow.ShowDialog(parentForm)
+        printWindow.Dispose()
         ' Deleted only after the modal preview closes, since the browser reads the file while it
         ' is shown.
         File.Delete(tempXML)
@@ -890,9 +891,9 @@ Public Class clsXmlDocment
         'Shift JIS または UTF-8（メタデータ利用者が選択する）、
         '原則的には "UTF-8"。UTF-8以外のエンコードはシステムによっては出力できないため、
         Dim targetNode As XmlNode = xmlDoc.SelectSingleNode(Me.getTagWithPrefix("MD_Metadata/characterSet"), _namespaceManager)
-        ' The character set code alone picks the encoding: 004 writes UTF-8, 023 writes Shift_JIS.
-        ' Encoding.GetEncoding("UTF-8") emits a byte order mark.
-        If targetNode.InnerText = "004" Then
+        ' The character set code alone picks the encoding: 023 writes Shift_JIS, any other code
+        ' UTF-8. Encoding.GetEncoding("UTF-8") emits a byte order mark.
+        If targetNode.InnerText <> "023" Then
             'エンコードを指定すればnodeの<?ファイルの記述は削除される。
             Dim e As XmlTextWriter = New XmlTextWriter(fileName, System.Text.Encoding.GetEncoding("UTF-8"))
             e.Formatting = Formatting.Indented

@@ -61,6 +61,8 @@ Public Class ucCheckedListBox
         Next
         _cloneNode = Nothing
         _parentNode = Nothing
+        _previousNode = Nothing
+        _nextNode = Nothing
         If Me.currentNode Is Nothing Then
             _isClear = False
             MyBase.AddPropInput = False
@@ -69,17 +71,21 @@ Public Class ucCheckedListBox
         _cloneNode = Me.currentNode.Clone
         _parentNode = Me.currentNode.ParentNode
         ' The siblings around the bound node are the anchor where rebuilt elements are inserted.
+        ' The next one is the first sibling with another name, as same-named ones are removed.
         _previousNode = Me.currentNode.PreviousSibling
         _nextNode = Me.currentNode.NextSibling
+        While _nextNode IsNot Nothing AndAlso _nextNode.Name = _cloneNode.Name
+            _nextNode = _nextNode.NextSibling
+        End While
         MyBase.AddPropInput = False
         Dim thisTempText As String
-        ' Each non-empty sibling with the same name ticks every item whose text begins with that
+        ' Each non-empty sibling with the same name ticks the items whose code equals that
         ' element's text.
         For Each chilldItem As XmlNode In _parentNode.ChildNodes
             If chilldItem.Name = _cloneNode.Name AndAlso chilldItem.InnerText <> "" Then
                 thisTempText = chilldItem.InnerText
                 For i As Integer = 0 To clbList.Items.Count - 1 Step 1
-                    If clbList.Items(i).ToString.Substring(0, thisTempText.Length) = thisTempText Then
+                    If getCodeValue(clbList.Items(i).ToString) = thisTempText Then
                         clbList.SetItemChecked(i, True)
                         MyBase.AddPropInput = True
                     End If
@@ -120,18 +126,21 @@ Public Class ucCheckedListBox
             _parentNode.RemoveChild(deleteNode)
         Next
         Dim changeNode As XmlNode = Nothing
+        ' Each element goes after the one inserted before it, so they keep list order.
+        Dim anchorNode As XmlNode = _previousNode
         MyBase.AddPropInput = False
         For i As Integer = 0 To clbList.Items.Count - 1
             If clbList.GetItemChecked(i) Then
                 changeNode = cloneNode.Clone
                 changeNode.InnerText = getCodeValue(clbList.Items(i).ToString)
-                If _previousNode IsNot Nothing Then
-                    _parentNode.InsertAfter(changeNode, _previousNode)
+                If anchorNode IsNot Nothing Then
+                    _parentNode.InsertAfter(changeNode, anchorNode)
                 ElseIf _nextNode IsNot Nothing Then
                     _parentNode.InsertBefore(changeNode, _nextNode)
                 Else
                     _parentNode.AppendChild(changeNode)
                 End If
+                anchorNode = changeNode
                 MyBase.AddPropInput = True
             End If
         Next

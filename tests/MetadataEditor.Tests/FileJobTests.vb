@@ -32,6 +32,13 @@ Public Class FileJobTests
         Dim text = IO.File.ReadAllText(path, System.Text.Encoding.GetEncoding("Shift_JIS"))
         Assert.StartsWith("<?xml version=""1.0"" encoding=""shift_jis""?>", text)
         Assert.Contains("<title>作業A</title>", text)
+
+        ' Any other character set writes UTF-8.
+        Doc(form).xmlDoc.SelectSingleNode("/*/*[local-name()='characterSet']").InnerText = "022"
+        Dim other = TempPath("save2.xml")
+        Answer(Press("OK"), ChooseFile(TempPath("save2")))
+        form.名前を付けて保存ToolStripMenuItem1.PerformClick()
+        Assert.Equal({&HEF, &HBB, &HBF}, IO.File.ReadAllBytes(other).Take(3).ToArray())
         form.Dispose()
     End Sub
 
@@ -39,6 +46,7 @@ Public Class FileJobTests
     Public Sub CsvSavedAndOpenedGivesBackTheValuesOfEveryGroup()
         Dim form = StartAdvanced()
         FillAdvanced(form)
+        Page(Of MetadataEditor.uc概要_基本情報)(form).ucTitle.txtText.Text = "空間データ""A"""
         Dim keywords = Page(Of MetadataEditor.uc概要_記述的キーワード)(form)
         keywords.Uc概要_記述的キーワード_パネル1.ucKeyWordType.cmbCombo.SelectedIndex = 2
         keywords.Uc概要_記述的キーワード_パネル2.ucKeyWordType.cmbCombo.SelectedIndex = 5
@@ -55,7 +63,7 @@ Public Class FileJobTests
         form.tsbOpen.PerformClick()
         Assert.Equal("002:場所", keywords.Uc概要_記述的キーワード_パネル1.ucKeyWordType.cmbCombo.Text)
         Assert.Equal("005:主題", keywords.Uc概要_記述的キーワード_パネル2.ucKeyWordType.cmbCombo.Text)
-        Assert.Equal("空間データA", Page(Of MetadataEditor.uc概要_基本情報)(form).ucTitle.txtText.Text)
+        Assert.Equal("空間データ""A""", Page(Of MetadataEditor.uc概要_基本情報)(form).ucTitle.txtText.Text)
         Assert.Equal("139.9", Area1(form).ucEast.txtText.Text)
         form.Dispose()
     End Sub
@@ -164,6 +172,23 @@ Public Class FileJobTests
         Assert.Equal("作業A", simple.ucTxtTitle.currentNode.InnerText)
         Assert.True(form.tsbUndo.Enabled)
         Assert.False(form.tsbRedo.Enabled)
+
+        ' One tick swapped for another leaves as many ticked, and is an edit of its own.
+        form.tsbMode.PerformClick()
+        Dim topic = Page(Of MetadataEditor.uc概要_主題分類)(form)
+        form.tvNodes.SelectedNode = form.tvNodes.Nodes.Find(topic.myName, True)(0)
+        Application.DoEvents()
+        Dim list = topic.UcClbDataBunrui.clbList
+        Dim tick = Sub(untick As Integer, check As Integer)
+                       form.ActiveControl = list : Application.DoEvents()
+                       If untick >= 0 Then list.SetItemChecked(untick, False)
+                       list.SetItemChecked(check, True)
+                       form.ActiveControl = form.tvNodes : Application.DoEvents()
+                   End Sub
+        tick(-1, 0) : tick(0, 1)
+        form.tsbUndo.PerformClick()
+        Assert.True(list.GetItemChecked(0))
+        Assert.False(list.GetItemChecked(1))
         form.Dispose()
     End Sub
 
