@@ -197,7 +197,8 @@ Public Class clsXmlDocment
                 ' Strips the fixed JGD2011 sentence that AddYoyakuText appends on save, so
                 ' repeated load and save does not stack it. The first Replace removes it together
                 ' with the line break AddYoyakuText put before it, which the parser reads as a
-                ' line feed alone. The second removes it when it is the whole text. Replace removes every occurrence, not only the trailing one.
+                ' line feed alone. The second removes it when it is the whole text. Replace
+                ' removes every occurrence, not only the trailing one.
                 If targetNode IsNot Nothing AndAlso targetNode.InnerText.EndsWith("座標参照系の測地原子はJGD2011を指定する。JGD2011は、平成23年10月21日時点の測量法施行令（昭和24年政令第322号）第2条及び第3条を典拠とする。") Then
                     targetNode.InnerText = targetNode.InnerText.Replace(vbLf + "座標参照系の測地原子はJGD2011を指定する。JGD2011は、平成23年10月21日時点の測量法施行令（昭和24年政令第322号）第2条及び第3条を典拠とする。", "").Replace( _
                         "座標参照系の測地原子はJGD2011を指定する。JGD2011は、平成23年10月21日時点の測量法施行令（昭和24年政令第322号）第2条及び第3条を典拠とする。", "")

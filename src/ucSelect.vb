@@ -68,18 +68,15 @@ Public Class ucSelect
 
 #Region "dependence Properties"
     ''' <summary>
-    ''' Call after the control is placed on its form. The loop climbs to the top-level control, and
-    ''' _panel ends as the nearest ucPanelCommon above this control, as getUcPanel finds for the
-    ''' others, or Nothing. The search then covers the whole form.
+    ''' Call after the control is placed on its form. _panel is the nearest ucPanelCommon above this
+    ''' control, found by getUcPanel as for the others, or Nothing. The loop climbs to the
+    ''' top-level control, so the search covers the whole form.
     ''' </summary>
     Public Sub setControlList()
 
-        _panel = Nothing
+        _panel = getUcPanel(Me)
         Dim countParent As System.Windows.Forms.Control = Me
         Do Until countParent.Parent Is Nothing
-            If _panel Is Nothing AndAlso TypeOf countParent.Parent Is ucPanelCommon Then
-                _panel = CType(countParent.Parent, ucPanelCommon)
-            End If
             countParent = countParent.Parent
         Loop
 
