@@ -340,8 +340,8 @@ Public Class clsCSVXML
                 currentRow = parser.ReadFields()
                 ' This fixed sentence is removed from the abstract before the row is stored.
                 If currentRow(0) = "MD_Metadata/identificationInfo/MD_DataIdentification/abstract" Then
-                    If currentRow(2).Contains("座標参照系の測地原子はJGD2011を指定する。JGD2011は、平成23年10月21日時点の測量法施行令（昭和24年政令第322号）第2条及び第3条を典拠とする。") = True Then
-                        currentRow(2) = currentRow(2).Replace("座標参照系の測地原子はJGD2011を指定する。JGD2011は、平成23年10月21日時点の測量法施行令（昭和24年政令第322号）第2条及び第3条を典拠とする。", "")
+                    If currentRow(2).Contains(CNST_TENKYO_ADDTEXT) = True Then
+                        currentRow(2) = currentRow(2).Replace(CNST_TENKYO_ADDTEXT, "")
                     End If
                 End If
 

@@ -199,9 +199,8 @@ Public Class clsXmlDocment
                 ' with the line break AddYoyakuText put before it, which the parser reads as a
                 ' line feed alone. The second removes it when it is the whole text. Replace
                 ' removes every occurrence, not only the trailing one.
-                If targetNode IsNot Nothing AndAlso targetNode.InnerText.EndsWith("座標参照系の測地原子はJGD2011を指定する。JGD2011は、平成23年10月21日時点の測量法施行令（昭和24年政令第322号）第2条及び第3条を典拠とする。") Then
-                    targetNode.InnerText = targetNode.InnerText.Replace(vbLf + "座標参照系の測地原子はJGD2011を指定する。JGD2011は、平成23年10月21日時点の測量法施行令（昭和24年政令第322号）第2条及び第3条を典拠とする。", "").Replace( _
-                        "座標参照系の測地原子はJGD2011を指定する。JGD2011は、平成23年10月21日時点の測量法施行令（昭和24年政令第322号）第2条及び第3条を典拠とする。", "")
+                If targetNode IsNot Nothing AndAlso targetNode.InnerText.EndsWith(CNST_TENKYO_ADDTEXT) Then
+                    targetNode.InnerText = targetNode.InnerText.Replace(vbLf + CNST_TENKYO_ADDTEXT, "").Replace(CNST_TENKYO_ADDTEXT, "")
                 End If
                 Windows.Forms.Cursor.Current = Cursors.Default
 
@@ -246,13 +245,13 @@ Public Class clsXmlDocment
                 Dim csvIO As clsCSVXML = New clsCSVXML(_initializer)
                 If _panels.CurrentPanel Is _panels.DefaultPanel Then
                     If CType(_panels.DefaultPanel, uc簡易).cmbAddYoyaku.cmbCombo.Text <> "" Then
-                        csvIO.export(Me, dialog.FileName, "座標参照系の測地原子はJGD2011を指定する。JGD2011は、平成23年10月21日時点の測量法施行令（昭和24年政令第322号）第2条及び第3条を典拠とする。")
+                        csvIO.export(Me, dialog.FileName, CNST_TENKYO_ADDTEXT)
                     Else
                         csvIO.export(Me, dialog.FileName, "")
                     End If
                 Else
                     If CType(_panels.Panels("データの概要_概要"), uc概要_基本情報).cmbAddYoyaku.cmbCombo.Text <> "" Then
-                        csvIO.export(Me, dialog.FileName, "座標参照系の測地原子はJGD2011を指定する。JGD2011は、平成23年10月21日時点の測量法施行令（昭和24年政令第322号）第2条及び第3条を典拠とする。")
+                        csvIO.export(Me, dialog.FileName, CNST_TENKYO_ADDTEXT)
                     Else
                         csvIO.export(Me, dialog.FileName, "")
                     End If
@@ -727,18 +726,14 @@ Public Class clsXmlDocment
         If ReferenceEquals(_panels.CurrentPanel, _panels.DefaultPanel) Then
             If CType(_panels.DefaultPanel, uc簡易).cmbAddYoyaku.cmbCombo.Text <> "" Then
                 locNode = xmlDoc.SelectSingleNode(getTagWithPrefix("MD_Metadata/identificationInfo/MD_DataIdentification/abstract"), _namespaceManager)
-                If locNode IsNot Nothing AndAlso locNode.InnerText.EndsWith( _
-                        "座標参照系の測地原子はJGD2011を指定する。JGD2011は、平成23年10月21日時点の測量法施行令（昭和24年政令第322号）第2条及び第3条を典拠とする。") = False Then
-                    locNode.InnerText = locNode.InnerText & Environment.NewLine & _
-                        "座標参照系の測地原子はJGD2011を指定する。JGD2011は、平成23年10月21日時点の測量法施行令（昭和24年政令第322号）第2条及び第3条を典拠とする。"
+                If locNode IsNot Nothing AndAlso locNode.InnerText.EndsWith(CNST_TENKYO_ADDTEXT) = False Then
+                    locNode.InnerText = locNode.InnerText & Environment.NewLine & CNST_TENKYO_ADDTEXT
                 End If
             End If
         ElseIf CType(_panels.Panels("データの概要_概要"), uc概要_基本情報).cmbAddYoyaku.cmbCombo.Text <> "" Then
             locNode = xmlDoc.SelectSingleNode(getTagWithPrefix("MD_Metadata/identificationInfo/MD_DataIdentification/abstract"), _namespaceManager)
-            If locNode IsNot Nothing AndAlso locNode.InnerText.EndsWith( _
-                    "座標参照系の測地原子はJGD2011を指定する。JGD2011は、平成23年10月21日時点の測量法施行令（昭和24年政令第322号）第2条及び第3条を典拠とする。") = False Then
-                locNode.InnerText = locNode.InnerText & Environment.NewLine & _
-                    "座標参照系の測地原子はJGD2011を指定する。JGD2011は、平成23年10月21日時点の測量法施行令（昭和24年政令第322号）第2条及び第3条を典拠とする。"
+            If locNode IsNot Nothing AndAlso locNode.InnerText.EndsWith(CNST_TENKYO_ADDTEXT) = False Then
+                locNode.InnerText = locNode.InnerText & Environment.NewLine & CNST_TENKYO_ADDTEXT
             End If
         End If
     End Sub

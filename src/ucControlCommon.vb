@@ -380,7 +380,7 @@ Public Class ucControlCommon
             temp_NewChild = createNotGroupTagNode(_xmlDoc.namespaceManager, beforeTag)
 
             '新しいノードを作成
-            newParentNode = _xmlDoc.xmlDoc.CreateElement(grouptTags(grouptTags.GetUpperBound(0)), "http://zgate.gsi.go.jp/ch/jmp/")
+            newParentNode = _xmlDoc.xmlDoc.CreateElement(grouptTags(grouptTags.GetUpperBound(0)), clsXmlDocment.CNST_NAMESPACE)
             ' A new group element goes right after the last existing one, so sibling groups stay
             ' together. InsertAfter requires lastParentNode to be a child of temp_NewChild.
             If lastParentNode IsNot Nothing Then
@@ -435,7 +435,7 @@ Public Class ucControlCommon
         ' Missing elements are created in the fixed namespace with no prefix. Each one is nested
         ' in the one before it, and the deepest is returned.
         For index As Integer = i To tags.GetUpperBound(0)
-            parentNode = _xmlDoc.xmlDoc.CreateElement(tags(index), "http://zgate.gsi.go.jp/ch/jmp/")
+            parentNode = _xmlDoc.xmlDoc.CreateElement(tags(index), clsXmlDocment.CNST_NAMESPACE)
             newChild.AppendChild(parentNode)
             newChild = parentNode
         Next index
@@ -491,7 +491,7 @@ Public Class ucControlCommon
 
         If xmlTag <> "" Then
             For index3 = index2 To tags.GetUpperBound(0)
-                newChild = _xmlDoc.xmlDoc.CreateElement(tags(index3), "http://zgate.gsi.go.jp/ch/jmp/")
+                newChild = _xmlDoc.xmlDoc.CreateElement(tags(index3), clsXmlDocment.CNST_NAMESPACE)
                 newParentNode.AppendChild(newChild)
                 newParentNode = newChild
             Next index3

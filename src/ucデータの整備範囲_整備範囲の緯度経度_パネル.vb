@@ -77,11 +77,11 @@ Public Class ucデータの整備範囲_整備範囲の緯度経度_パネル
     End Sub
 
     Private Sub btnLink_Click(sender As Object, e As EventArgs) Handles btnLink.Click
-        System.Diagnostics.Process.Start("http://psgsv.gsi.go.jp/koukyou/rect/index.html")
+        System.Diagnostics.Process.Start(CNST_LINK_URL)
     End Sub
 
     Private Sub btnLink2_Click(sender As Object, e As EventArgs) Handles btnLink2.Click
-        System.Diagnostics.Process.Start("http://psgsv.gsi.go.jp/koukyou/rect/index.html")
+        System.Diagnostics.Process.Start(CNST_LINK_URL)
     End Sub
 
     Public Overrides Sub setValidateGroup()

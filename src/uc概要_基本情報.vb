@@ -13,7 +13,7 @@ Partial Public Class uc概要_基本情報
 
         ' InitializeComponent() 呼び出しの後で初期化を追加します。
         cmbAddYoyaku.cmbCombo.Items.Add("")
-        cmbAddYoyaku.cmbCombo.Items.Add("座標参照系の測地原子はJGD2011を指定する。JGD2011は、平成23年10月21日時点の測量法施行令（昭和24年政令第322号）第2条及び第3条を典拠とする。")
+        cmbAddYoyaku.cmbCombo.Items.Add(CNST_TENKYO_ADDTEXT)
         Me.titleValue = CNST_TITLE
         Me.BunruiValue = CNST_BUNRUI
         'Initialize用実行

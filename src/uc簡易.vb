@@ -7,7 +7,7 @@ Public Class uc簡易
         ' Item order matters: zahyokeiComboEventHandler selects index 0 for this blank entry and
         ' index 1 for the JGD2011 note below.
         cmbAddYoyaku.cmbCombo.Items.Add("")
-        cmbAddYoyaku.cmbCombo.Items.Add("座標参照系の測地原子はJGD2011を指定する。JGD2011は、平成23年10月21日時点の測量法施行令（昭和24年政令第322号）第2条及び第3条を典拠とする。")
+        cmbAddYoyaku.cmbCombo.Items.Add(CNST_TENKYO_ADDTEXT)
         AddHandler UcIkeidoZahyo.cmbCombo.TextChanged, AddressOf Me.zahyokeiComboEventHandler
         AddHandler UcHeimenChokkakuZahyo.cmbCombo.TextChanged, AddressOf Me.zahyokeiComboEventHandler
         myName = CNST_NAME
@@ -37,7 +37,7 @@ Public Class uc簡易
     End Sub
 
     Private Sub btnLink_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLink.Click
-        System.Diagnostics.Process.Start("http://psgsv.gsi.go.jp/koukyou/rect/index.html")
+        System.Diagnostics.Process.Start(CNST_LINK_URL)
     End Sub
 
     '緯度経度を度分秒形式で入力する
