@@ -10,10 +10,10 @@ Public Class clsInitializer
         ' Resolved beside the executing assembly, so the current directory does not matter.
         fileName = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly.Location) & "\" & CNST_FILENAME
         ' initialize also needs the file at xmlDoc.initFileName to exist, or loading fails.
-        _isInitialized = Initialize(fileName, New clsXmlDocment(CType(Nothing, clsInitializer)))
+        _isInitialized = Initialize(fileName, New clsXmlDocment(Nothing))
     End Sub
     Public Sub New(ByVal fileName As String)
-        _isInitialized = Initialize(fileName, New clsXmlDocment(CType(Nothing, clsInitializer)))
+        _isInitialized = Initialize(fileName, New clsXmlDocment(Nothing))
     End Sub
     Public ReadOnly Property isInitialized As Boolean
         Get

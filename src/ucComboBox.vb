@@ -432,7 +432,7 @@ Public Class ucComboBox
         RaiseMessage()
 
         If Not recordClass Is Nothing Then
-            recordClass.setStartValue(CType(Me, Windows.Forms.Control))
+            recordClass.setStartValue(Me)
         End If
 
     End Sub
@@ -445,7 +445,7 @@ Public Class ucComboBox
     Private Sub cmbCombo_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbCombo.Leave
 
         If Not recordClass Is Nothing Then
-            recordClass.setEndValue(CType(Me, Windows.Forms.Control))
+            recordClass.setEndValue(Me)
         End If
 
     End Sub

@@ -182,12 +182,11 @@ Public Class ucDate
         ' and clears the node.
         If Integer.TryParse(txtYear.Text, year) = True AndAlso 1900 <= year AndAlso year <= 2999 AndAlso DateTime.TryParse(txtYear.Text & "/" & txtMonth.Text & "/" & txtDay.Text, value) = True Then
             ' A date outside the picker range leaves the node and AddPropInput unchanged.
-            If CType(dtpDate.MinDate, DateTime) <= value AndAlso _
-                CType(dtpDate.MaxDate, DateTime) >= value Then
+            If dtpDate.MinDate <= value AndAlso dtpDate.MaxDate >= value Then
                 ' The node always stores year-month-day with hyphens, e.g. "2024-03-05".
                 currentNode.InnerText = value.Year.ToString("0000") & "-" & value.Month.ToString("00") & "-" & value.Day.ToString("00")
                 ' This raises dtpDate_ValueChanged, which rewrites all three boxes.
-                dtpDate.Value = CType(value, Date)
+                dtpDate.Value = value
                 AddPropInput = True
             End If
         Else
