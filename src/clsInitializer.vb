@@ -157,7 +157,6 @@ Public Class clsInitializer
     ''' Only these three control types receive a code list. Others are ignored.
     ''' </summary>
     Private Sub setCode(ByRef ucControl As ucControlCommon, ByRef data As initData)
-        Dim codeList As IList(Of Code) = Nothing
         If TypeOf ucControl Is ucCheckedListBox Then
             DirectCast(ucControl, ucCheckedListBox).AddPropCodeList = createCodeList(data.codeFile)
         ElseIf TypeOf ucControl Is ucComboBox Then

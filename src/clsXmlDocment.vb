@@ -530,7 +530,6 @@ Public Class clsXmlDocment
         Dim targetPath As String = ""
         Dim nodes As XmlNodeList
         Dim newNode As XmlNode
-        Dim saveNodeNames As IList(Of String) = New List(Of String)
 
         node = targetNode
         Do While node.ParentNode IsNot Nothing

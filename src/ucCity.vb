@@ -116,7 +116,7 @@ Public Class ucCity
         If _frmCity.Visible Then
             While objControl IsNot Nothing
                 If TypeOf objControl Is Form Then
-                    RemoveHandler CType(objControl, Form).LocationChanged, AddressOf formLocationChanged
+                    RemoveHandler objControl.LocationChanged, AddressOf formLocationChanged
                 End If
                 objControl = objControl.Parent
             End While
@@ -130,8 +130,8 @@ Public Class ucCity
                     objTopForm = CType(objControl, Form)
                     ' The picker is repositioned whenever any enclosing form moves. Leaving the field
                     ' hides the picker without letting go, so the handler is taken off first.
-                    RemoveHandler CType(objControl, Form).LocationChanged, AddressOf formLocationChanged
-                    AddHandler CType(objControl, Form).LocationChanged, AddressOf formLocationChanged
+                    RemoveHandler objControl.LocationChanged, AddressOf formLocationChanged
+                    AddHandler objControl.LocationChanged, AddressOf formLocationChanged
                 End If
                 objControl = objControl.Parent
             End While
@@ -145,21 +145,20 @@ Public Class ucCity
     End Sub
     Private Sub setLocation()
         Dim objControl As Control = Me
-        Dim formLocation As Point = New System.Drawing.Point
-        Dim obeyX As Integer
-        Dim obeyY As Integer
+        Dim screenX As Integer
+        Dim screenY As Integer
         ' Adds up control locations to reach screen coordinates. Forms also add their border
         ' widths and caption height.
         While objControl IsNot Nothing
             If TypeOf objControl Is Form Then
-                obeyX = obeyX + CType(objControl, Form).Location.X
-                obeyY = obeyY + CType(objControl, Form).Location.Y
-                obeyX = obeyX + (SystemInformation.Border3DSize.Width + SystemInformation.BorderSize.Width)
-                obeyY = obeyY + (SystemInformation.Border3DSize.Height + SystemInformation.BorderSize.Height)
-                obeyY = obeyY + SystemInformation.CaptionHeight
+                screenX = screenX + objControl.Location.X
+                screenY = screenY + objControl.Location.Y
+                screenX = screenX + (SystemInformation.Border3DSize.Width + SystemInformation.BorderSize.Width)
+                screenY = screenY + (SystemInformation.Border3DSize.Height + SystemInformation.BorderSize.Height)
+                screenY = screenY + SystemInformation.CaptionHeight
             Else
-                obeyX = obeyX + objControl.Location.X
-                obeyY = obeyY + objControl.Location.Y
+                screenX = screenX + objControl.Location.X
+                screenY = screenY + objControl.Location.Y
             End If
             objControl = objControl.Parent
         End While
@@ -167,7 +166,7 @@ Public Class ucCity
         ' The picker's right edge lines up with the button's right edge, just below it. With
         ' Panel1 247 wide and btnShow at 223 and 24 wide, the picker's left edge falls on Panel1's
         ' left edge.
-        _frmCity.Location = New Point(obeyX + Me.Panel1.Location.X + Me.btnShow.Location.X + Me.btnShow.Width - _frmCity.Width, obeyY + Me.btnShow.Location.Y + Me.btnShow.Height)
+        _frmCity.Location = New Point(screenX + Me.Panel1.Location.X + Me.btnShow.Location.X + Me.btnShow.Width - _frmCity.Width, screenY + Me.btnShow.Location.Y + Me.btnShow.Height)
     End Sub
     Private Sub formLocationChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         setLocation()

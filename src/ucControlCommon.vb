@@ -241,7 +241,6 @@ Public Class ucControlCommon
 
         'タグを「/」で分割
         Dim tags() As String = _XmlTag.Split("/")
-        Dim currentTag As String = ""
 
         'グループタグ名が空白の場合
         If _xmlGroupTag = "" Then
@@ -364,7 +363,7 @@ Public Class ucControlCommon
         Dim i As Integer = 0, j As Integer = 0
 
         Dim beforeTag As String
-        Dim temp_NewChild As XmlNode
+        Dim beforeTagNode As XmlNode
 
         '取得したグループタグ名のノードがNothing=グループタグが作られていない場合はグループタグ名まずを作る
         If parentNode Is Nothing Then
@@ -377,18 +376,18 @@ Public Class ucControlCommon
             Next
             If beforeTag <> "" Then beforeTag = beforeTag.Substring(1)
 
-            temp_NewChild = createNotGroupTagNode(_xmlDoc.namespaceManager, beforeTag)
+            beforeTagNode = createNotGroupTagNode(_xmlDoc.namespaceManager, beforeTag)
 
             '新しいノードを作成
             newParentNode = _xmlDoc.xmlDoc.CreateElement(grouptTags(grouptTags.GetUpperBound(0)), clsXmlDocment.CNST_NAMESPACE)
             ' A new group element goes right after the last existing one, so sibling groups stay
-            ' together. InsertAfter requires lastParentNode to be a child of temp_NewChild.
+            ' together. InsertAfter requires lastParentNode to be a child of beforeTagNode.
             If lastParentNode IsNot Nothing Then
                 'すでにグループタグがある場合は、最後のグループタグの後ろへ
-                temp_NewChild.InsertAfter(newParentNode, lastParentNode)
+                beforeTagNode.InsertAfter(newParentNode, lastParentNode)
             Else
                 'グループタグが無ければ、末尾へ
-                temp_NewChild.AppendChild(newParentNode)
+                beforeTagNode.AppendChild(newParentNode)
 
             End If
             parentNode = newParentNode

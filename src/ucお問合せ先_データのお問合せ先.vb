@@ -147,16 +147,12 @@ Public Class ucお問合せ先_データのお問合せ先
         ' The key must match the one under which the metadata contact panel is registered in
         ' formPanels.Panels.
         Dim メタデータ作成元パネル As ucCommon = formPanels.Panels("お問合せ先_メタデータのお問合せ先")
-        ' DirectCast throws InvalidCastException if the registered panel is another type.
-        Dim コピー先パネル As ucお問合せ先_メタデータのお問合せ先 = _
-            DirectCast(メタデータ作成元パネル, ucお問合せ先_メタデータのお問合せ先)
         ' The name must match the designer's Name of the first panel on the metadata contact
         ' panel. A lookup that returns Nothing passes DirectCast as Nothing, and a control of
         ' another type throws.
-        Dim コピー先 As ucPanelCommon = DirectCast( _
+        Dim コピー元 As ucPanelCommon = DirectCast( _
             メタデータ作成元パネル.getChildControl("Ucお問合せ先_メタデータのお問合せ先_パネル1"), ucPanelCommon)
 
-        ' The argument is the metadata panel's first contact, despite the variable name.
-        Me.Ucお問合せ先_メタデータのお問合せ先_パネル1.copyValue(コピー先)
+        Me.Ucお問合せ先_メタデータのお問合せ先_パネル1.copyValue(コピー元)
     End Sub
 End Class
