@@ -164,10 +164,10 @@ Public Class frmDoFunByoInput
     Private Sub ChangeValueEventHanlder()
         ' This runs on every ChangeValue from any boundary control, so the OK button follows the
         ' latest state of all four fields, not just the one that changed.
-        If Me.UcDoFunByoE.D = -9999 AndAlso _
-                Me.UcDoFunByoW.D = -9999 AndAlso _
-                Me.UcDoFunByoN.D = -9999 AndAlso _
-                    Me.UcDoFunByoS.D = -9999 Then
+        If Me.UcDoFunByoE.D = ucDoFunByo.CNST_NG_VALUE AndAlso _
+                Me.UcDoFunByoW.D = ucDoFunByo.CNST_NG_VALUE AndAlso _
+                Me.UcDoFunByoN.D = ucDoFunByo.CNST_NG_VALUE AndAlso _
+                    Me.UcDoFunByoS.D = ucDoFunByo.CNST_NG_VALUE Then
             'すべての境界が-9999であれば値は入力されていない
             Me.btnOK.Enabled = False
         Else
