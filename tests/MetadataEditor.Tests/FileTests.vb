@@ -1,4 +1,4 @@
-Public Class FileJobTests
+Public Class FileTests
     Private Const Sentence As String = "座標参照系の測地原子はJGD2011を指定する。JGD2011は、平成23年10月21日時点の測量法施行令（昭和24年政令第322号）第2条及び第3条を典拠とする。"
 
     <Fact>
