@@ -229,7 +229,6 @@ Public Class clsSurveyXML
         Dim f As Boolean
 
         Dim sindex As Integer = -1
-        Dim eindex As Integer = -1
 
         Dim currentGetValue As String = ""
         Do While Not fileStream.EndOfStream
@@ -263,10 +262,7 @@ Public Class clsSurveyXML
                 currentGetValue &= userLine
             End If
 
-            '</Tag>があった場合、eindexは数値に置き換わる。
-            '現在の行に</Tag>を含んでいたら、その数値（index)をeindexに入れる
             If userLine.IndexOf("</" & getTag & ">") <> -1 Then
-                eindex = userLine.IndexOf("</" & getTag & ">")
                 Return currentGetValue
             End If
 

@@ -38,16 +38,15 @@ Public Class frm1
                     End If
                     If MyArgPanel.isAdding = True Then
                         'ノードを追加する
-                        Dim nodeAdd As TreeNode = Nothing
 
                         ' Image indices match SetTreeNodeImage: 2 for all entered, 1 for missing
                         ' required input, 0 otherwise.
                         If uc.isAllEntry = entryChildEventArgs.enmEntryChange.AllEntry Then
-                            nodeAdd = tree(0).Nodes.Add(MyArgPanel.Name, MyArgPanel.page.titleValue, 2, 2)
+                            tree(0).Nodes.Add(MyArgPanel.Name, MyArgPanel.page.titleValue, 2, 2)
                         ElseIf uc.isAllEntry = entryChildEventArgs.enmEntryChange.NotEntryChildExists Then
-                            nodeAdd = tree(0).Nodes.Add(MyArgPanel.Name, MyArgPanel.page.titleValue, 1, 1)
+                            tree(0).Nodes.Add(MyArgPanel.Name, MyArgPanel.page.titleValue, 1, 1)
                         Else
-                            nodeAdd = tree(0).Nodes.Add(MyArgPanel.Name, MyArgPanel.page.titleValue, 0, 0)
+                            tree(0).Nodes.Add(MyArgPanel.Name, MyArgPanel.page.titleValue, 0, 0)
                         End If
                         'ここで追加ノードに応じてパネルの入力を可能にする
                         uc.ControlEnabled = True
@@ -633,15 +632,15 @@ Public Class frm1
     ''' </summary>
     Private Sub CreateTreeNodes()
         Me.tvNodes.Nodes.Clear()
-        Dim child As TreeNode = Me.tvNodes.Nodes.Add("スタート", "スタート")
-        child = Me.tvNodes.Nodes.Add("データの概要", "データの概要", 3, 3)
-        child = Me.tvNodes.Nodes.Add("データの整備範囲", "データの整備範囲", 3, 3)
-        child = Me.tvNodes.Nodes.Add("お問合せ先", "お問合せ先", 3, 3)
-        child = Me.tvNodes.Nodes.Add("データの座標参照系", "データの座標参照系", 3, 3)
-        child = Me.tvNodes.Nodes.Add("データの配布情報", "データの配布情報", 3, 3)
-        child = Me.tvNodes.Nodes.Add("データの品質情報", "データの品質情報", 3, 3)
-        child = Me.tvNodes.Nodes.Add("メタデータの情報", "メタデータの情報", 3, 3)
-        child = Me.tvNodes.Nodes.Add("完了", "完了")
+        Me.tvNodes.Nodes.Add("スタート", "スタート")
+        Me.tvNodes.Nodes.Add("データの概要", "データの概要", 3, 3)
+        Me.tvNodes.Nodes.Add("データの整備範囲", "データの整備範囲", 3, 3)
+        Me.tvNodes.Nodes.Add("お問合せ先", "お問合せ先", 3, 3)
+        Me.tvNodes.Nodes.Add("データの座標参照系", "データの座標参照系", 3, 3)
+        Me.tvNodes.Nodes.Add("データの配布情報", "データの配布情報", 3, 3)
+        Me.tvNodes.Nodes.Add("データの品質情報", "データの品質情報", 3, 3)
+        Me.tvNodes.Nodes.Add("メタデータの情報", "メタデータの情報", 3, 3)
+        Me.tvNodes.Nodes.Add("完了", "完了")
     End Sub
 
     ''' <summary>
