@@ -50,13 +50,12 @@ Public Class frmCitySelect
         Me.Hide()
     End Sub
     ''' <summary>
-    ''' The split falls after the first of 都, 道, 府 or 県 from the third character on, as every
-    ''' prefecture name has two or three characters before its suffix: "京都府京都市" gives "京都府"
-    ''' and "京都市".
+    ''' The split falls after the prefecture name's suffix (getPrefectureEndIndex): "京都府京都市"
+    ''' gives "京都府" and "京都市".
     ''' </summary>
     Private Sub setValue(ByVal value As String)
         Dim lastCharaIndex As Integer = -1
-        lastCharaIndex = value.IndexOfAny("都道府県".ToCharArray, Math.Min(2, value.Length))
+        lastCharaIndex = getPrefectureEndIndex(value)
         If lastCharaIndex = -1 Then
             _value = ""
             Exit Sub

@@ -67,13 +67,13 @@ Public Class ucCity
     End Sub
 
     ''' <summary>
-    ''' Returns the text up to and including the first of 都, 道, 府 or 県 from the third character
-    ''' on, e.g. "神奈川県横浜市" gives "神奈川県" and "京都府京都市" gives "京都府". With none of them
-    ''' the whole text is returned.
+    ''' Returns the text up to and including the prefecture name's suffix (getPrefectureEndIndex),
+    ''' e.g. "神奈川県横浜市" gives "神奈川県" and "京都府京都市" gives "京都府". With no suffix the
+    ''' whole text is returned.
     ''' </summary>
     Public Overrides Function getValue() As String
         Dim index As Integer = -1
-        index = Me.txtText.Text.IndexOfAny("都道府県".ToCharArray, Math.Min(2, Me.txtText.Text.Length))
+        index = getPrefectureEndIndex(Me.txtText.Text)
 
         If index = -1 Then
             Return Me.txtText.Text
